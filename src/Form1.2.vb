@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim dbPath As String = Path.Combine(
     Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData),
-    "DALDERA\handboek.mdb")
+    "HSTB\handboek.mdb")
     Dim connString As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbPath};Persist Security Info=False;"
 
     Public Sub New()
@@ -57,7 +57,7 @@ Partial Public Class Form1
         Try
             Dim dbFile As String = IO.Path.Combine(
             Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData),
-            "DALDERA", "handboek.mdb")
+            "HSTB", "handboek.mdb")
 
             ' Verify database exists
             If Not IO.File.Exists(dbFile) Then

@@ -42,7 +42,7 @@ Public Class Form10
 
     Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim dbpath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\hboek.mdb")
+            Dim dbpath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "hboek.mdb")
 
             ' If the file is missing, the report keeps its designer source and shows no rows.
             If Not File.Exists(dbpath) Then

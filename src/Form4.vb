@@ -94,7 +94,7 @@ Public Class Form4
 
         ' The database sits in the machine-wide application data folder, shared by every Windows
         ' user.
-        Dim dbPath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\handboek.mdb")
+        Dim dbPath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\handboek.mdb")
 
         Dim connectionString As String =
         "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & dbPath & ";Persist Security Info=False;"

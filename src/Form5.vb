@@ -25,7 +25,7 @@ Public Class Form5
     Private Sub btnBackup_Click(sender As Object, e As EventArgs) Handles btnBackup.Click
         Try
             ' Restore writes to this same path, so the two must stay in step.
-            Dim dbPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\handboek.mdb") ' הנתיב למסד הנתונים המקורי
+            Dim dbPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "handboek.mdb") ' הנתיב למסד הנתונים המקורי
             Dim backupFolder As String = "C:\Backup" ' תיקיית הגיבוי
 
             If Not Directory.Exists(backupFolder) Then Directory.CreateDirectory(backupFolder)
@@ -159,7 +159,7 @@ Public Class Form5
         Dim selectedFile As String = CheckedListBox1.SelectedItem.ToString()
         Dim backupFolder As String = "C:\Backup"
         Dim sourcePath As String = Path.Combine(backupFolder, selectedFile)
-        Dim destinationPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\handboek.mdb")
+        Dim destinationPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "handboek.mdb")
 
         Try
             ' Validate backup file

@@ -25,7 +25,7 @@ Public Class Form6
     Private Sub btnBackup_Click(sender As Object, e As EventArgs) Handles btnBackup.Click
         Try
             ' 1. Locate HSTB\hboek.mdb
-            Dim hstbPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\hboek.mdb")
+            Dim hstbPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "hboek.mdb")
 
             ' 2. Ensure backup folder exists
             Dim backupFolder As String = "C:\Backup\LEARNERS"
@@ -89,10 +89,10 @@ Public Class Form6
         Dim selectedBackup As String = CheckedListBox1.SelectedItem.ToString()
 
         ' 3. Full path to the selected backup file
-        Dim backupFilePath As String = System.IO.Path.Combine("C:\Backup\learners", selectedBackup)
+        Dim backupFilePath As String = System.IO.Path.Combine("C:\Backup\LEARNERS", selectedBackup)
 
         ' 4. Full path to the current HSTB\hboek.mdb
-        Dim hstbPath As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\hboek.mdb")
+        Dim hstbPath As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "hboek.mdb")
 
         ' Restore works on the highlighted item, not on the checked ones. With CheckOnClick, one
         ' click both selects and checks.
@@ -175,8 +175,7 @@ Public Class Form6
     Private Sub btnBackup2_Click(sender As Object, e As EventArgs) Handles btnBackup2.Click
         CheckedListBox1.Items.Clear() ' Empty it first
 
-        ' Windows paths ignore case, so "learners" and "LEARNERS" name the same folder.
-        Dim backupFolder As String = "C:\Backup\learners"
+        Dim backupFolder As String = "C:\Backup\LEARNERS"
         ' GetFiles throws if the folder does not exist, so Make folder or Backup has to run first.
         Dim backupFiles() As String = Directory.GetFiles(backupFolder)
 

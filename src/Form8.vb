@@ -57,7 +57,7 @@ Public Class Form8
         Timer1.Start()
 
         cmbPhase.Items.Clear()
-        cmbPhase.Items.AddRange(New String() {"GET", "FET"})
+        cmbPhase.Items.AddRange(New String() {"GET", "FET", "FP", "IP", "SP"})
 
         ClearAllFields()
         Me.WindowState = FormWindowState.Maximized

@@ -156,7 +156,7 @@ Public Class Form9
 
     Private Sub LoadData()
         ' 🗂️ Path to the Access database file
-        Dim dbFilePath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\hboek.mdb")
+        Dim dbFilePath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\hboek.mdb")
 
         ' 🔗 Connection string
         Dim connStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbFilePath};Persist Security Info=False;"
@@ -200,7 +200,7 @@ Public Class Form9
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' 🗂️ Path to the Access database file
-        Dim dbFilePath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\hboek.mdb")
+        Dim dbFilePath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\hboek.mdb")
         ' 🔗 Connection string
         Dim connStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbFilePath};Persist Security Info=False;"
 

@@ -39,7 +39,7 @@ Public Class cemis
         Try
             Dim dbPath As String = Path.Combine(
             Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData),
-            "HSTB\hboek.mdb"
+            "HSTB", "hboek.mdb"
         )
             If Not File.Exists(dbPath) Then
                 MessageBox.Show("❌ Database not found at: " & dbPath, "File Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -1,0 +1,7 @@
+-- handboek.mdb: the textbook register (Table1) and the school name (Table2), as handboekDataSet has them.
+CREATE TABLE Table1 (
+    ID TEXT, PHASE TEXT, TITLE TEXT, DISTRIBUTOR TEXT, ISBN TEXT, GRADE TEXT, CLASSNAME TEXT,
+    CYCLE TEXT, SUBJECT TEXT, LEARNERS TEXT, TOTAL TEXT, GOOD TEXT, TORN TEXT, NEED TEXT,
+    ISSUED TEXT, [RETURN] DATETIME
+);
+CREATE TABLE Table2 (SchoolName TEXT);

@@ -122,7 +122,11 @@ Public Class Dialogs
     End Property
 
     Private Shared Function Field(target As Object, name As String) As Object
-        Return target.GetType().GetField(name, Hidden)?.GetValue(target)
+        Dim type As Type = target.GetType()
+        While type IsNot Nothing AndAlso type.GetField(name, Hidden) Is Nothing
+            type = type.BaseType
+        End While
+        Return type?.GetField(name, Hidden).GetValue(target)
     End Function
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles Ticker.Tick

@@ -174,7 +174,17 @@ Namespace Global.System.Data.OleDb
                 Dim rows As New List(Of Object())
                 While reader.Read()
                     Dim row(reader.FieldCount - 1) As Object
-                    reader.GetValues(row)
+                    For i As Integer = 0 To row.Length - 1
+                        Try
+                            row(i) = reader.GetValue(i)
+                        Catch ex As FormatException
+                            ' A date column holding a date written as text: Access reads it in the
+                            ' current culture.
+                            Dim text As String = reader.GetString(i)
+                            Dim day As Date
+                            row(i) = If(Date.TryParse(text, day), CObj(day), text)
+                        End Try
+                    Next
                     rows.Add(row)
                 End While
                 For i As Integer = 0 To reader.FieldCount - 1

@@ -163,7 +163,7 @@ Public Class RegisterTests
                  register.txtgood.Text = "many"
                  register.Button1.PerformClick()
                  Assert.Equal(("-5", "+30"), (register.txtneed.Text, register.txttorn.Text))
-                 Assert.Equal(System.Drawing.Color.Red, register.txtneed.ForeColor)
+                 Assert.Equal(Color.Red, register.txtneed.ForeColor)
              End Sub)
     End Sub
 

@@ -83,15 +83,15 @@ Partial Class Form1
         Me.LBLID.AutoSize = True
         Me.LBLID.Location = New System.Drawing.Point(12, 39)
         Me.LBLID.Name = "LBLID"
-        Me.LBLID.Size = New System.Drawing.Size(90, 13)
+        Me.LBLID.Size = New System.Drawing.Size(75, 13)
         Me.LBLID.TabIndex = 0
         Me.LBLID.Text = "ID"
         '
         'txtid
         '
-        Me.txtid.Location = New System.Drawing.Point(112, 36)
+        Me.txtid.Location = New System.Drawing.Point(92, 36)
         Me.txtid.Name = "txtid"
-        Me.txtid.Size = New System.Drawing.Size(190, 20)
+        Me.txtid.Size = New System.Drawing.Size(150, 20)
         Me.txtid.TabIndex = 1
         '
         'Label14
@@ -99,15 +99,15 @@ Partial Class Form1
         Me.Label14.AutoSize = True
         Me.Label14.Location = New System.Drawing.Point(12, 67)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(90, 13)
+        Me.Label14.Size = New System.Drawing.Size(75, 13)
         Me.Label14.TabIndex = 2
         Me.Label14.Text = "PHASE"
         '
         'cmbphase
         '
-        Me.cmbphase.Location = New System.Drawing.Point(112, 64)
+        Me.cmbphase.Location = New System.Drawing.Point(92, 64)
         Me.cmbphase.Name = "cmbphase"
-        Me.cmbphase.Size = New System.Drawing.Size(190, 20)
+        Me.cmbphase.Size = New System.Drawing.Size(150, 20)
         Me.cmbphase.TabIndex = 3
         '
         'Label2
@@ -115,15 +115,15 @@ Partial Class Form1
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(12, 95)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(90, 13)
+        Me.Label2.Size = New System.Drawing.Size(75, 13)
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "GRADE"
         '
         'cmbgrade
         '
-        Me.cmbgrade.Location = New System.Drawing.Point(112, 92)
+        Me.cmbgrade.Location = New System.Drawing.Point(92, 92)
         Me.cmbgrade.Name = "cmbgrade"
-        Me.cmbgrade.Size = New System.Drawing.Size(190, 20)
+        Me.cmbgrade.Size = New System.Drawing.Size(150, 20)
         Me.cmbgrade.TabIndex = 5
         '
         'Label3
@@ -131,15 +131,15 @@ Partial Class Form1
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(12, 123)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(90, 13)
+        Me.Label3.Size = New System.Drawing.Size(75, 13)
         Me.Label3.TabIndex = 6
         Me.Label3.Text = "CLASS"
         '
         'cmbclass
         '
-        Me.cmbclass.Location = New System.Drawing.Point(112, 120)
+        Me.cmbclass.Location = New System.Drawing.Point(92, 120)
         Me.cmbclass.Name = "cmbclass"
-        Me.cmbclass.Size = New System.Drawing.Size(190, 20)
+        Me.cmbclass.Size = New System.Drawing.Size(150, 20)
         Me.cmbclass.TabIndex = 7
         '
         'Label15
@@ -147,15 +147,15 @@ Partial Class Form1
         Me.Label15.AutoSize = True
         Me.Label15.Location = New System.Drawing.Point(12, 151)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(90, 13)
+        Me.Label15.Size = New System.Drawing.Size(75, 13)
         Me.Label15.TabIndex = 8
         Me.Label15.Text = "SUBJECT"
         '
         'cmbsubject
         '
-        Me.cmbsubject.Location = New System.Drawing.Point(112, 148)
+        Me.cmbsubject.Location = New System.Drawing.Point(92, 148)
         Me.cmbsubject.Name = "cmbsubject"
-        Me.cmbsubject.Size = New System.Drawing.Size(190, 20)
+        Me.cmbsubject.Size = New System.Drawing.Size(150, 20)
         Me.cmbsubject.TabIndex = 9
         '
         'Label4
@@ -163,214 +163,214 @@ Partial Class Form1
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(12, 179)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(90, 13)
+        Me.Label4.Size = New System.Drawing.Size(75, 13)
         Me.Label4.TabIndex = 10
         Me.Label4.Text = "CYCLE"
         '
         'txtcycle
         '
-        Me.txtcycle.Location = New System.Drawing.Point(112, 176)
+        Me.txtcycle.Location = New System.Drawing.Point(92, 176)
         Me.txtcycle.Name = "txtcycle"
-        Me.txtcycle.Size = New System.Drawing.Size(190, 20)
+        Me.txtcycle.Size = New System.Drawing.Size(150, 20)
         Me.txtcycle.TabIndex = 11
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(322, 39)
+        Me.Label5.Location = New System.Drawing.Point(252, 39)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(90, 13)
+        Me.Label5.Size = New System.Drawing.Size(75, 13)
         Me.Label5.TabIndex = 12
         Me.Label5.Text = "TITLE"
         '
         'txttitle
         '
-        Me.txttitle.Location = New System.Drawing.Point(422, 36)
+        Me.txttitle.Location = New System.Drawing.Point(332, 36)
         Me.txttitle.Name = "txttitle"
-        Me.txttitle.Size = New System.Drawing.Size(190, 20)
+        Me.txttitle.Size = New System.Drawing.Size(150, 20)
         Me.txttitle.TabIndex = 13
         '
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Location = New System.Drawing.Point(322, 67)
+        Me.Label11.Location = New System.Drawing.Point(252, 67)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(90, 13)
+        Me.Label11.Size = New System.Drawing.Size(75, 13)
         Me.Label11.TabIndex = 14
         Me.Label11.Text = "DISTRIBUTOR"
         '
         'txtdistributor
         '
-        Me.txtdistributor.Location = New System.Drawing.Point(422, 64)
+        Me.txtdistributor.Location = New System.Drawing.Point(332, 64)
         Me.txtdistributor.Name = "txtdistributor"
-        Me.txtdistributor.Size = New System.Drawing.Size(190, 20)
+        Me.txtdistributor.Size = New System.Drawing.Size(150, 20)
         Me.txtdistributor.TabIndex = 15
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(322, 95)
+        Me.Label6.Location = New System.Drawing.Point(252, 95)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(90, 13)
+        Me.Label6.Size = New System.Drawing.Size(75, 13)
         Me.Label6.TabIndex = 16
         Me.Label6.Text = "ISBN"
         '
         'txtisbn
         '
-        Me.txtisbn.Location = New System.Drawing.Point(422, 92)
+        Me.txtisbn.Location = New System.Drawing.Point(332, 92)
         Me.txtisbn.Name = "txtisbn"
-        Me.txtisbn.Size = New System.Drawing.Size(190, 20)
+        Me.txtisbn.Size = New System.Drawing.Size(150, 20)
         Me.txtisbn.TabIndex = 17
         '
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(322, 123)
+        Me.Label16.Location = New System.Drawing.Point(252, 123)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(90, 13)
+        Me.Label16.Size = New System.Drawing.Size(75, 13)
         Me.Label16.TabIndex = 18
         Me.Label16.Text = "LEARNERS"
         '
         'txtlearners
         '
-        Me.txtlearners.Location = New System.Drawing.Point(422, 120)
+        Me.txtlearners.Location = New System.Drawing.Point(332, 120)
         Me.txtlearners.Name = "txtlearners"
-        Me.txtlearners.Size = New System.Drawing.Size(190, 20)
+        Me.txtlearners.Size = New System.Drawing.Size(150, 20)
         Me.txtlearners.TabIndex = 19
         '
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(322, 151)
+        Me.Label1.Location = New System.Drawing.Point(252, 151)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(90, 13)
+        Me.Label1.Size = New System.Drawing.Size(75, 13)
         Me.Label1.TabIndex = 20
         Me.Label1.Text = "TOTAL"
         '
         'txttotal
         '
-        Me.txttotal.Location = New System.Drawing.Point(422, 148)
+        Me.txttotal.Location = New System.Drawing.Point(332, 148)
         Me.txttotal.Name = "txttotal"
-        Me.txttotal.Size = New System.Drawing.Size(190, 20)
+        Me.txttotal.Size = New System.Drawing.Size(150, 20)
         Me.txttotal.TabIndex = 21
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(322, 179)
+        Me.Label9.Location = New System.Drawing.Point(252, 179)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(90, 13)
+        Me.Label9.Size = New System.Drawing.Size(75, 13)
         Me.Label9.TabIndex = 22
         Me.Label9.Text = "GOOD"
         '
         'txtgood
         '
-        Me.txtgood.Location = New System.Drawing.Point(422, 176)
+        Me.txtgood.Location = New System.Drawing.Point(332, 176)
         Me.txtgood.Name = "txtgood"
-        Me.txtgood.Size = New System.Drawing.Size(190, 20)
+        Me.txtgood.Size = New System.Drawing.Size(150, 20)
         Me.txtgood.TabIndex = 23
         '
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(632, 39)
+        Me.Label10.Location = New System.Drawing.Point(492, 39)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(90, 13)
+        Me.Label10.Size = New System.Drawing.Size(85, 13)
         Me.Label10.TabIndex = 24
         Me.Label10.Text = "TORN"
         '
         'txttorn
         '
-        Me.txttorn.Location = New System.Drawing.Point(732, 36)
+        Me.txttorn.Location = New System.Drawing.Point(582, 36)
         Me.txttorn.Name = "txttorn"
-        Me.txttorn.Size = New System.Drawing.Size(190, 20)
+        Me.txttorn.Size = New System.Drawing.Size(150, 20)
         Me.txttorn.TabIndex = 25
         '
         'Label12
         '
         Me.Label12.AutoSize = True
-        Me.Label12.Location = New System.Drawing.Point(632, 67)
+        Me.Label12.Location = New System.Drawing.Point(492, 67)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(90, 13)
+        Me.Label12.Size = New System.Drawing.Size(85, 13)
         Me.Label12.TabIndex = 26
         Me.Label12.Text = "NEED"
         '
         'txtneed
         '
-        Me.txtneed.Location = New System.Drawing.Point(732, 64)
+        Me.txtneed.Location = New System.Drawing.Point(582, 64)
         Me.txtneed.Name = "txtneed"
-        Me.txtneed.Size = New System.Drawing.Size(190, 20)
+        Me.txtneed.Size = New System.Drawing.Size(150, 20)
         Me.txtneed.TabIndex = 27
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(632, 95)
+        Me.Label7.Location = New System.Drawing.Point(492, 95)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(90, 13)
+        Me.Label7.Size = New System.Drawing.Size(85, 13)
         Me.Label7.TabIndex = 28
         Me.Label7.Text = "ISSUED"
         '
         'txtissued
         '
-        Me.txtissued.Location = New System.Drawing.Point(732, 92)
+        Me.txtissued.Location = New System.Drawing.Point(582, 92)
         Me.txtissued.Name = "txtissued"
-        Me.txtissued.Size = New System.Drawing.Size(190, 20)
+        Me.txtissued.Size = New System.Drawing.Size(150, 20)
         Me.txtissued.TabIndex = 29
         '
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(632, 123)
+        Me.Label8.Location = New System.Drawing.Point(492, 123)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(90, 13)
+        Me.Label8.Size = New System.Drawing.Size(85, 13)
         Me.Label8.TabIndex = 30
         Me.Label8.Text = "ISSUE DATE"
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(732, 120)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(582, 120)
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Size = New System.Drawing.Size(120, 20)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(150, 20)
         Me.DateTimePicker1.TabIndex = 31
         '
         'Label13
         '
         Me.Label13.AutoSize = True
-        Me.Label13.Location = New System.Drawing.Point(632, 151)
+        Me.Label13.Location = New System.Drawing.Point(492, 151)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(90, 13)
+        Me.Label13.Size = New System.Drawing.Size(85, 13)
         Me.Label13.TabIndex = 32
         Me.Label13.Text = "RETURN DATE"
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.Location = New System.Drawing.Point(732, 148)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(582, 148)
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(120, 20)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(150, 20)
         Me.DateTimePicker2.TabIndex = 33
         '
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(632, 179)
+        Me.Label17.Location = New System.Drawing.Point(492, 179)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(90, 13)
+        Me.Label17.Size = New System.Drawing.Size(85, 13)
         Me.Label17.TabIndex = 34
         Me.Label17.Text = "TODAY"
         '
         'lbldate
         '
         Me.lbldate.AutoSize = True
-        Me.lbldate.Location = New System.Drawing.Point(732, 176)
+        Me.lbldate.Location = New System.Drawing.Point(582, 176)
         Me.lbldate.Name = "lbldate"
-        Me.lbldate.Size = New System.Drawing.Size(190, 20)
+        Me.lbldate.Size = New System.Drawing.Size(150, 20)
         Me.lbldate.TabIndex = 35
         '
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(942, 39)
+        Me.Label18.Location = New System.Drawing.Point(832, 39)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(90, 13)
         Me.Label18.TabIndex = 36
@@ -378,15 +378,15 @@ Partial Class Form1
         '
         'txtSearch
         '
-        Me.txtSearch.Location = New System.Drawing.Point(1042, 36)
+        Me.txtSearch.Location = New System.Drawing.Point(927, 36)
         Me.txtSearch.Name = "txtSearch"
-        Me.txtSearch.Size = New System.Drawing.Size(120, 20)
+        Me.txtSearch.Size = New System.Drawing.Size(80, 20)
         Me.txtSearch.TabIndex = 37
         '
         'Label22
         '
         Me.Label22.AutoSize = True
-        Me.Label22.Location = New System.Drawing.Point(942, 67)
+        Me.Label22.Location = New System.Drawing.Point(832, 67)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(90, 13)
         Me.Label22.TabIndex = 38
@@ -394,43 +394,43 @@ Partial Class Form1
         '
         'txtDeleteCycle
         '
-        Me.txtDeleteCycle.Location = New System.Drawing.Point(1042, 64)
+        Me.txtDeleteCycle.Location = New System.Drawing.Point(927, 64)
         Me.txtDeleteCycle.Name = "txtDeleteCycle"
-        Me.txtDeleteCycle.Size = New System.Drawing.Size(120, 20)
+        Me.txtDeleteCycle.Size = New System.Drawing.Size(80, 20)
         Me.txtDeleteCycle.TabIndex = 39
         '
         'btnDate1
         '
-        Me.btnDate1.Location = New System.Drawing.Point(842, 118)
+        Me.btnDate1.Location = New System.Drawing.Point(737, 118)
         Me.btnDate1.Name = "btnDate1"
-        Me.btnDate1.Size = New System.Drawing.Size(90, 24)
+        Me.btnDate1.Size = New System.Drawing.Size(85, 24)
         Me.btnDate1.TabIndex = 40
         Me.btnDate1.Text = "SET ISSUED"
         Me.btnDate1.UseVisualStyleBackColor = True
         '
         'btnUpdateReturnDate
         '
-        Me.btnUpdateReturnDate.Location = New System.Drawing.Point(842, 146)
+        Me.btnUpdateReturnDate.Location = New System.Drawing.Point(737, 146)
         Me.btnUpdateReturnDate.Name = "btnUpdateReturnDate"
-        Me.btnUpdateReturnDate.Size = New System.Drawing.Size(90, 24)
+        Me.btnUpdateReturnDate.Size = New System.Drawing.Size(85, 24)
         Me.btnUpdateReturnDate.TabIndex = 41
         Me.btnUpdateReturnDate.Text = "RETURN ALL"
         Me.btnUpdateReturnDate.UseVisualStyleBackColor = True
         '
         'btnSearch
         '
-        Me.btnSearch.Location = New System.Drawing.Point(1162, 34)
+        Me.btnSearch.Location = New System.Drawing.Point(1012, 34)
         Me.btnSearch.Name = "btnSearch"
-        Me.btnSearch.Size = New System.Drawing.Size(90, 24)
+        Me.btnSearch.Size = New System.Drawing.Size(85, 24)
         Me.btnSearch.TabIndex = 42
         Me.btnSearch.Text = "SEARCH"
         Me.btnSearch.UseVisualStyleBackColor = True
         '
         'btnDeleteCycle
         '
-        Me.btnDeleteCycle.Location = New System.Drawing.Point(1162, 62)
+        Me.btnDeleteCycle.Location = New System.Drawing.Point(1012, 62)
         Me.btnDeleteCycle.Name = "btnDeleteCycle"
-        Me.btnDeleteCycle.Size = New System.Drawing.Size(90, 24)
+        Me.btnDeleteCycle.Size = New System.Drawing.Size(85, 24)
         Me.btnDeleteCycle.TabIndex = 43
         Me.btnDeleteCycle.Text = "DELETE CYCLE"
         Me.btnDeleteCycle.UseVisualStyleBackColor = True
@@ -439,106 +439,106 @@ Partial Class Form1
         '
         Me.btninsert.Location = New System.Drawing.Point(12, 210)
         Me.btninsert.Name = "btninsert"
-        Me.btninsert.Size = New System.Drawing.Size(98, 30)
+        Me.btninsert.Size = New System.Drawing.Size(86, 30)
         Me.btninsert.TabIndex = 44
         Me.btninsert.Text = "INSERT"
         Me.btninsert.UseVisualStyleBackColor = True
         '
         'btnUpdate
         '
-        Me.btnUpdate.Location = New System.Drawing.Point(116, 210)
+        Me.btnUpdate.Location = New System.Drawing.Point(102, 210)
         Me.btnUpdate.Name = "btnUpdate"
-        Me.btnUpdate.Size = New System.Drawing.Size(98, 30)
+        Me.btnUpdate.Size = New System.Drawing.Size(86, 30)
         Me.btnUpdate.TabIndex = 45
         Me.btnUpdate.Text = "UPDATE"
         Me.btnUpdate.UseVisualStyleBackColor = True
         '
         'btnNew
         '
-        Me.btnNew.Location = New System.Drawing.Point(220, 210)
+        Me.btnNew.Location = New System.Drawing.Point(192, 210)
         Me.btnNew.Name = "btnNew"
-        Me.btnNew.Size = New System.Drawing.Size(98, 30)
+        Me.btnNew.Size = New System.Drawing.Size(86, 30)
         Me.btnNew.TabIndex = 46
         Me.btnNew.Text = "NEW"
         Me.btnNew.UseVisualStyleBackColor = True
         '
         'btnDelete
         '
-        Me.btnDelete.Location = New System.Drawing.Point(324, 210)
+        Me.btnDelete.Location = New System.Drawing.Point(282, 210)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(98, 30)
+        Me.btnDelete.Size = New System.Drawing.Size(86, 30)
         Me.btnDelete.TabIndex = 47
         Me.btnDelete.Text = "DELETE"
         Me.btnDelete.UseVisualStyleBackColor = True
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(428, 210)
+        Me.Button1.Location = New System.Drawing.Point(372, 210)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(98, 30)
+        Me.Button1.Size = New System.Drawing.Size(86, 30)
         Me.Button1.TabIndex = 48
         Me.Button1.Text = "CALCULATE"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'btnReport
         '
-        Me.btnReport.Location = New System.Drawing.Point(532, 210)
+        Me.btnReport.Location = New System.Drawing.Point(462, 210)
         Me.btnReport.Name = "btnReport"
-        Me.btnReport.Size = New System.Drawing.Size(98, 30)
+        Me.btnReport.Size = New System.Drawing.Size(86, 30)
         Me.btnReport.TabIndex = 49
         Me.btnReport.Text = "REPORTS"
         Me.btnReport.UseVisualStyleBackColor = True
         '
         'btnexcel
         '
-        Me.btnexcel.Location = New System.Drawing.Point(636, 210)
+        Me.btnexcel.Location = New System.Drawing.Point(552, 210)
         Me.btnexcel.Name = "btnexcel"
-        Me.btnexcel.Size = New System.Drawing.Size(98, 30)
+        Me.btnexcel.Size = New System.Drawing.Size(86, 30)
         Me.btnexcel.TabIndex = 50
         Me.btnexcel.Text = "EXCEL"
         Me.btnexcel.UseVisualStyleBackColor = True
         '
         'btnBackup
         '
-        Me.btnBackup.Location = New System.Drawing.Point(740, 210)
+        Me.btnBackup.Location = New System.Drawing.Point(642, 210)
         Me.btnBackup.Name = "btnBackup"
-        Me.btnBackup.Size = New System.Drawing.Size(98, 30)
+        Me.btnBackup.Size = New System.Drawing.Size(86, 30)
         Me.btnBackup.TabIndex = 51
         Me.btnBackup.Text = "BACKUP"
         Me.btnBackup.UseVisualStyleBackColor = True
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(844, 210)
+        Me.Button2.Location = New System.Drawing.Point(732, 210)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(98, 30)
+        Me.Button2.Size = New System.Drawing.Size(86, 30)
         Me.Button2.TabIndex = 52
         Me.Button2.Text = "LEARNERS"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'btnReset
         '
-        Me.btnReset.Location = New System.Drawing.Point(948, 210)
+        Me.btnReset.Location = New System.Drawing.Point(822, 210)
         Me.btnReset.Name = "btnReset"
-        Me.btnReset.Size = New System.Drawing.Size(98, 30)
+        Me.btnReset.Size = New System.Drawing.Size(86, 30)
         Me.btnReset.TabIndex = 53
         Me.btnReset.Text = "RESET"
         Me.btnReset.UseVisualStyleBackColor = True
         '
         'btnExport
         '
-        Me.btnExport.Location = New System.Drawing.Point(1052, 210)
+        Me.btnExport.Location = New System.Drawing.Point(912, 210)
         Me.btnExport.Name = "btnExport"
-        Me.btnExport.Size = New System.Drawing.Size(98, 30)
+        Me.btnExport.Size = New System.Drawing.Size(86, 30)
         Me.btnExport.TabIndex = 54
         Me.btnExport.Text = "EXPORT PDF"
         Me.btnExport.UseVisualStyleBackColor = True
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(1156, 210)
+        Me.Button3.Location = New System.Drawing.Point(1002, 210)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(98, 30)
+        Me.Button3.Size = New System.Drawing.Size(86, 30)
         Me.Button3.TabIndex = 55
         Me.Button3.Text = "EXIT"
         Me.Button3.UseVisualStyleBackColor = True
@@ -553,7 +553,7 @@ Partial Class Form1
         Me.DataGridView1.Location = New System.Drawing.Point(12, 250)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.Size = New System.Drawing.Size(1240, 420)
+        Me.DataGridView1.Size = New System.Drawing.Size(1076, 420)
         Me.DataGridView1.TabIndex = 56
         '
         'MenuStrip1
@@ -561,7 +561,7 @@ Partial Class Form1
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
-        Me.MenuStrip1.Size = New System.Drawing.Size(1264, 24)
+        Me.MenuStrip1.Size = New System.Drawing.Size(1100, 24)
         Me.MenuStrip1.TabIndex = 57
         Me.MenuStrip1.Text = "MenuStrip1"
         '
@@ -601,7 +601,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1264, 681)
+        Me.ClientSize = New System.Drawing.Size(1100, 681)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.btnExport)

@@ -63,11 +63,11 @@ Namespace Global.Microsoft.Reporting.WinForms
         Inherits UserControl
 
         Public Property ProcessingMode As ProcessingMode
-        Public Property LocalReport As New LocalReport()
+        Public ReadOnly Property LocalReport As New LocalReport()
         Public ReadOnly Property ServerReport As New ServerReport()
 
         Public Sub Reset()
-            LocalReport = New LocalReport()
+            _LocalReport = New LocalReport()
             Controls.Clear()
         End Sub
 

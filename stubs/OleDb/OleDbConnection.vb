@@ -133,7 +133,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function GetSchema(collectionName As String) As DataTable
-            Return Query("SELECT name AS TABLE_NAME, 'TABLE' AS TABLE_TYPE FROM sqlite_master WHERE type = 'table' ORDER BY name", {})
+            Return Query("SELECT name AS TABLE_NAME FROM sqlite_master WHERE type = 'table' ORDER BY name", {})
         End Function
 
         Public Function GetOleDbSchemaTable(schema As Guid, restrictions As Object()) As DataTable

@@ -37,11 +37,11 @@ Partial Public Class Form1
             End Using
 
             ' Ensure date formatting after data load
-            If DataGridView1.Columns.Count > 13 Then
-                DataGridView1.Columns(13).DefaultCellStyle.Format = "dd/MM/yyyy"
-            End If
             If DataGridView1.Columns.Count > 14 Then
                 DataGridView1.Columns(14).DefaultCellStyle.Format = "dd/MM/yyyy"
+            End If
+            If DataGridView1.Columns.Count > 15 Then
+                DataGridView1.Columns(15).DefaultCellStyle.Format = "dd/MM/yyyy"
             End If
 
         Catch ex As Exception
@@ -685,7 +685,7 @@ Partial Public Class Form1
     Public Sub LoadRestoredDatabase()
         Try
             ' ✅ Path to restored .mdb
-            Dim dbFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "DALDERA\hanboek.mdb")
+            Dim dbFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "handboek.mdb")
 
             ' If the file is missing, the grid and dataset are left as they were.
             If Not File.Exists(dbFile) Then

@@ -216,6 +216,7 @@ Public Class Form5
             ' Proceed with restoring the selected backup
             File.Copy(sourcePath, destinationPath, True)
             MessageBox.Show("✅ Backup file has been restored successfully.", "Restore", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Form1.LoadRestoredDatabase()
 
             ' Clear all checkboxes
             For i As Integer = 0 To CheckedListBox1.Items.Count - 1

@@ -248,8 +248,8 @@ Public Class Form8
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Every 5 seconds the grid gets a fresh copy of all rows. That can replace search results
-    ''' before searchTimer's 10 seconds run out, and it keeps running while this form is hidden.
+    ''' Every 5 seconds the grid gets a fresh copy of all rows. A search stops it until
+    ''' searchTimer's 10 seconds run out, and it keeps running while this form is hidden.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         LoadData()
@@ -457,6 +457,7 @@ Public Class Form8
             RemoveHandler searchTimer.Tick, AddressOf ClearSearchResults
             AddHandler searchTimer.Tick, AddressOf ClearSearchResults
             searchTimer.Interval = 10000
+            StopTimer()
             searchTimer.Start()
         Catch ex As Exception
             MessageBox.Show("❌ Error searching: " & ex.Message, "Search Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -471,6 +472,7 @@ Public Class Form8
         searchTimer.Stop()
         RemoveHandler searchTimer.Tick, AddressOf ClearSearchResults
         Binding_data()
+        Timer1.Start()
 
     End Sub
     Private Sub BAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BAToolStripMenuItem.Click

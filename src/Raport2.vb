@@ -70,8 +70,8 @@ Public Class Raport2
     End Sub
 
     Private Sub BACKToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles BACKToolStripMenuItem.Click
-        ' Hiding keeps this form alive; Application.Exit still closes it.
-        Me.Hide()
+        ' Closing disposes this form, so the next opening loads the rows and school name again.
+        Me.Close()
         Form2.Show()
     End Sub
 End Class

@@ -89,13 +89,12 @@ Public Class cemis
     End Sub
 
     ''' <summary>
-    ''' The form is hidden, not closed, so it stays in memory and Load does not run again if it is
-    ''' shown later.
+    ''' The form is closed, so Load runs again and reads the rows anew when it is shown later.
     ''' </summary>
     Private Sub BACKToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BACKToolStripMenuItem.Click
 
         Form10.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub ReportViewer1_Load(sender As Object, e As EventArgs) Handles ReportViewer1.Load

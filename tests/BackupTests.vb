@@ -38,12 +38,17 @@ Public Class BackupTests
                      Assert.False(File.Exists(Path.Combine("C:\Backup", "learners.mdb")))
                      Assert.DoesNotContain("learners.mdb", ItemsOf(backup.CheckedListBox1))
 
-                     Textbooks("DELETE FROM Table1")
+                     Textbooks("DELETE FROM Table1; INSERT INTO Table1 (ID, TITLE) VALUES ('T2', 'Added later')")
+                     backup.btnHome.PerformClick()
+                     Dim register = Shown(Of Form1)()
+                     register.Timer1.Stop()
+                     Assert.Equal("T2", register.DataGridView1.Rows(0).Cells(0).Value)
                      backup.CheckedListBox1.SelectedItem = saved
                      backup.btnRestore.PerformClick()
-                     Assert.Equal("✅ Backup file has been restored successfully.", dialogs.Last)
+                     Assert.Equal({"✅ Backup file has been restored successfully.", "✅ Restored database loaded successfully!"}, dialogs.Said.Skip(dialogs.Said.Count - 2))
                      Assert.Equal({"Kept in the backup"}, Textbooks("SELECT TITLE FROM Table1").Select(Function(r) r(0)))
-                     Assert.NotNull(Shown(Of Form1)())
+                     Assert.Equal({"T1"}, register.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value))
+                     Assert.Same(register, Shown(Of Form1)())
                  End Using
              End Sub)
     End Sub

@@ -108,12 +108,15 @@ Public Class LearnerTests
                      screen.btnSearch.PerformClick()
                      Assert.Equal({"L1", "L3"}, GridIds(screen))
                      screen.cmbClassname.Text = "B"
+                     screen.Timer1.Start()
                      screen.btnSearch.PerformClick()
                      Assert.Equal({"L3"}, GridIds(screen))
                      Assert.Equal(10000, screen.searchTimer.Interval)
+                     Assert.False(screen.Timer1.Enabled)
                  End Using
                  screen.searchTimer.Interval = 100
                  WaitFor(Function() GridIds(screen).Length = 3)
+                 Assert.True(screen.Timer1.Enabled)
              End Sub)
     End Sub
 

@@ -48,6 +48,7 @@ Public Class RegisterTests
                  Textbooks("INSERT INTO Table1 (ID, TITLE) VALUES ('T3', 'Atlas')")
                  register.Timer1.Interval = 100
                  WaitFor(Function() register.DataGridView1.Rows.Count = 3)
+                 Assert.Equal("dd/MM/yyyy", register.DataGridView1.Columns("RETURN").DefaultCellStyle.Format)
              End Sub)
     End Sub
 

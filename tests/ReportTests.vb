@@ -40,10 +40,15 @@ Public Class ReportTests
     <Fact>
     Public Sub J21_Raport2ShowsAllTextbooksWithTheSchoolName()
         OnUi(Sub()
-                 OpenReports().Raport2ToolStripMenuItem.PerformClick()
+                 Dim reports = OpenReports()
+                 reports.Raport2ToolStripMenuItem.PerformClick()
                  Dim view = Shown(Harness.Shown(Of Raport2)().ReportViewer1)
                  Assert.Contains("SchoolName: Greenfield High", view.Heading)
                  Assert.Equal({"T2", "T1"}, view.Rows)
+                 Harness.Shown(Of Raport2)().BACKToolStripMenuItem.PerformClick()
+                 Textbooks("INSERT INTO Table1 (ID, TITLE) VALUES ('T3', 'Atlas')")
+                 reports.Raport2ToolStripMenuItem.PerformClick()
+                 Assert.Equal({"T2", "T1", "T3"}, Shown(Harness.Shown(Of Raport2)().ReportViewer1).Rows)
              End Sub)
     End Sub
 
@@ -136,6 +141,12 @@ Public Class ReportTests
                  Dim view = Shown(Harness.Shown(Of cemis)().ReportViewer1)
                  Assert.Equal({"L2", "L1", "L3"}, view.Rows)
                  Assert.Contains("SchoolName: Greenfield High", view.Heading)
+                 Harness.Shown(Of cemis)().BACKToolStripMenuItem.PerformClick()
+                 Learners("INSERT INTO Table2 (ID, LEARNER) VALUES ('L4', 'Dan Brown')")
+                 Dim reports = Harness.Shown(Of Form10)()
+                 reports.RadioButton3.Checked = True
+                 reports.btnLoadReport.PerformClick()
+                 Assert.Equal({"L2", "L1", "L3", "L4"}, Shown(Harness.Shown(Of cemis)().ReportViewer1).Rows)
              End Sub)
     End Sub
 

@@ -42,11 +42,15 @@ Partial Public Class Form1
         End If
         Dim result = MessageBox.Show("This will delete ALL records for cycle '" & txtDeleteCycle.Text.Trim() & "'." & vbCrLf & "Are you sure?", "Confirm Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If result = vbYes Then
-            Dim deletedCount As Integer = DeleteRecordsByCycle(txtDeleteCycle.Text.Trim())
-            MessageBox.Show(deletedCount & " record(s) deleted.", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            ' The box is cleared only after a confirmed delete, so a cancelled delete keeps the
-            ' entry.
-            txtDeleteCycle.Clear()
+            Try
+                Dim deletedCount As Integer = DeleteRecordsByCycle(txtDeleteCycle.Text.Trim())
+                MessageBox.Show(deletedCount & " record(s) deleted.", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' The box is cleared only after a delete that went through, so a cancelled or
+                ' failed delete keeps the entry.
+                txtDeleteCycle.Clear()
+            Catch ex As Exception
+                MessageBox.Show("Error deleting records: " & ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
     End Sub
 
@@ -112,101 +116,107 @@ Partial Public Class Form1
 
         ' A4 in landscape with 20-point margins on every side.
         Dim doc As New Document(PageSize.A4.Rotate(), 20, 20, 20, 20)
-        PdfWriter.GetInstance(doc, New FileStream(sfd.FileName, FileMode.Create))
-        doc.Open()
+        Try
+            Using stream As New FileStream(sfd.FileName, FileMode.Create)
+                PdfWriter.GetInstance(doc, stream)
+                doc.Open()
 
-        Dim titleFont = FontFactory.GetFont("Helvetica-Bold", 16)
-        Dim schoolFont = FontFactory.GetFont("Helvetica-Bold", 12)
-        Dim gradeFont = FontFactory.GetFont("Helvetica-Bold", 13)
-        Dim headerFont = FontFactory.GetFont("Helvetica-Bold", 11)
-        Dim normalFont = FontFactory.GetFont("Helvetica", 10)
-        Dim shortageFont = FontFactory.GetFont("Helvetica-Bold", 10, BaseColor.RED)
+                Dim titleFont = FontFactory.GetFont("Helvetica-Bold", 16)
+                Dim schoolFont = FontFactory.GetFont("Helvetica-Bold", 12)
+                Dim gradeFont = FontFactory.GetFont("Helvetica-Bold", 13)
+                Dim headerFont = FontFactory.GetFont("Helvetica-Bold", 11)
+                Dim normalFont = FontFactory.GetFont("Helvetica", 10)
+                Dim shortageFont = FontFactory.GetFont("Helvetica-Bold", 10, BaseColor.RED)
 
-        ' Header
-        Dim title As New Paragraph("Home Language and Mathematics Textbook Report", titleFont)
-        title.Alignment = Element.ALIGN_CENTER
-        doc.Add(title)
-        Dim school As New Paragraph(schoolName, schoolFont)
-        school.Alignment = Element.ALIGN_CENTER
-        doc.Add(school)
-        ' A blank paragraph acts as a spacer before the first subject.
-        doc.Add(New Paragraph(" "))
+                ' Header
+                Dim title As New Paragraph("Home Language and Mathematics Textbook Report", titleFont)
+                title.Alignment = Element.ALIGN_CENTER
+                doc.Add(title)
+                Dim school As New Paragraph(schoolName, schoolFont)
+                school.Alignment = Element.ALIGN_CENTER
+                doc.Add(school)
+                ' A blank paragraph acts as a spacer before the first subject.
+                doc.Add(New Paragraph(" "))
 
-        ' Prepare data
-        Dim rows = DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) If(r.Cells(8).Value, "").ToString()).ThenBy(Function(r) If(r.Cells(5).Value, "").ToString()).ThenBy(Function(r) If(r.Cells(6).Value, "").ToString())
-        ' These must match the subject cell exactly, underscores included. Rows with any other
-        ' subject appear in no table and no total.
-        Dim subjects As String() = {"Home_Language", "Mathematics", "Mathematics_Literacy"}
-        Dim globalTextbooks As Integer = 0
-        Dim globalShortage As Integer = 0
+                ' Prepare data
+                Dim rows = DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) If(r.Cells(8).Value, "").ToString()).ThenBy(Function(r) If(r.Cells(5).Value, "").ToString()).ThenBy(Function(r) If(r.Cells(6).Value, "").ToString())
+                ' These must match the subject cell exactly, underscores included. Rows with any other
+                ' subject appear in no table and no total.
+                Dim subjects As String() = {"Home_Language", "Mathematics", "Mathematics_Literacy"}
+                Dim globalTextbooks As Integer = 0
+                Dim globalShortage As Integer = 0
 
-        For Each subject As String In subjects
-            Dim gradeHeader As New Paragraph(subject.Replace("_", " "), gradeFont)
-            gradeHeader.SpacingBefore = 10
-            doc.Add(gradeHeader)
+                For Each subject As String In subjects
+                    Dim gradeHeader As New Paragraph(subject.Replace("_", " "), gradeFont)
+                    gradeHeader.SpacingBefore = 10
+                    doc.Add(gradeHeader)
 
-            ' Cells fill the table left to right, so each record must add exactly six cells or
-            ' later rows shift columns.
-            Dim table As New PdfPTable(6)
-            table.WidthPercentage = 100
-            table.AddCell(New Phrase("Grade", headerFont))
-            table.AddCell(New Phrase("Class", headerFont))
-            table.AddCell(New Phrase("Cycle", headerFont))
-            table.AddCell(New Phrase("Learners", headerFont))
-            table.AddCell(New Phrase("Total", headerFont))
-            table.AddCell(New Phrase("Needed", headerFont))
+                    ' Cells fill the table left to right, so each record must add exactly six cells or
+                    ' later rows shift columns.
+                    Dim table As New PdfPTable(6)
+                    table.WidthPercentage = 100
+                    table.AddCell(New Phrase("Grade", headerFont))
+                    table.AddCell(New Phrase("Class", headerFont))
+                    table.AddCell(New Phrase("Cycle", headerFont))
+                    table.AddCell(New Phrase("Learners", headerFont))
+                    table.AddCell(New Phrase("Total", headerFont))
+                    table.AddCell(New Phrase("Needed", headerFont))
 
-            Dim subjectTextbooks As Integer = 0
-            Dim subjectShortage As Integer = 0
+                    Dim subjectTextbooks As Integer = 0
+                    Dim subjectShortage As Integer = 0
 
-            For Each r In rows
-                Dim subj = If(r.Cells(8).Value, "").ToString()
-                If subj = subject Then
-                    Dim g = If(r.Cells(5).Value, "").ToString()
-                    Dim c = If(r.Cells(6).Value, "").ToString()
-                    Dim cycle = If(r.Cells(7).Value, "").ToString()
-                    ' Learners are printed as they appear in the grid and are never summed.
-                    Dim learners = If(r.Cells(9).Value, "").ToString()
-                    Dim total As Integer = 0
-                    Dim needed As Integer = 0
-                    ' A blank or non-numeric cell leaves the value at 0, so "12a" counts as 0
-                    ' books.
-                    Integer.TryParse(If(r.Cells(10).Value, "0").ToString(), total)
-                    Integer.TryParse(If(r.Cells(13).Value, "0").ToString(), needed)
+                    For Each r In rows
+                        Dim subj = If(r.Cells(8).Value, "").ToString()
+                        If subj = subject Then
+                            Dim g = If(r.Cells(5).Value, "").ToString()
+                            Dim c = If(r.Cells(6).Value, "").ToString()
+                            Dim cycle = If(r.Cells(7).Value, "").ToString()
+                            ' Learners are printed as they appear in the grid and are never summed.
+                            Dim learners = If(r.Cells(9).Value, "").ToString()
+                            Dim total As Integer = 0
+                            Dim needed As Integer = 0
+                            ' A blank or non-numeric cell leaves the value at 0, so "12a" counts as 0
+                            ' books.
+                            Integer.TryParse(If(r.Cells(10).Value, "0").ToString(), total)
+                            Integer.TryParse(If(r.Cells(13).Value, "0").ToString(), needed)
 
-                    subjectTextbooks += total
-                    globalTextbooks += total
-                    table.AddCell(g)
-                    table.AddCell(c)
-                    table.AddCell(cycle)
-                    table.AddCell(learners)
-                    table.AddCell(total.ToString())
+                            subjectTextbooks += total
+                            globalTextbooks += total
+                            table.AddCell(g)
+                            table.AddCell(c)
+                            table.AddCell(cycle)
+                            table.AddCell(learners)
+                            table.AddCell(total.ToString())
 
-                    ' Negative values are shortages and are shown in red
-                    If needed < 0 Then
-                        table.AddCell(New Phrase(needed.ToString(), shortageFont))
-                        ' Only negative values add to the shortage, so the shortage total is never
-                        ' above zero. For example, needed values of -3, 5 and -2 give -5.
-                        subjectShortage += needed
-                        globalShortage += needed
-                    Else
-                        table.AddCell(needed.ToString())
-                    End If
-                End If
-            Next
-            doc.Add(table)
-            doc.Add(New Paragraph("Total Textbooks: " & subjectTextbooks, normalFont))
-            doc.Add(New Paragraph("Total Shortage: " & subjectShortage, normalFont))
-            doc.Add(New Paragraph(" "))
-        Next
+                            ' Negative values are shortages and are shown in red
+                            If needed < 0 Then
+                                table.AddCell(New Phrase(needed.ToString(), shortageFont))
+                                ' Only negative values add to the shortage, so the shortage total is never
+                                ' above zero. For example, needed values of -3, 5 and -2 give -5.
+                                subjectShortage += needed
+                                globalShortage += needed
+                            Else
+                                table.AddCell(needed.ToString())
+                            End If
+                        End If
+                    Next
+                    doc.Add(table)
+                    doc.Add(New Paragraph("Total Textbooks: " & subjectTextbooks, normalFont))
+                    doc.Add(New Paragraph("Total Shortage: " & subjectShortage, normalFont))
+                    doc.Add(New Paragraph(" "))
+                Next
 
-        doc.Add(New Paragraph("OVERALL TOTALS", gradeFont))
-        ' The overall lines use the default font, not normalFont.
-        doc.Add(New Paragraph("Total Textbooks: " & globalTextbooks))
-        doc.Add(New Paragraph("Total Shortage: " & globalShortage))
+                doc.Add(New Paragraph("OVERALL TOTALS", gradeFont))
+                ' The overall lines use the default font, not normalFont.
+                doc.Add(New Paragraph("Total Textbooks: " & globalTextbooks))
+                doc.Add(New Paragraph("Total Shortage: " & globalShortage))
 
-        doc.Close()
-        MessageBox.Show("Report exported successfully.")
+                doc.Close()
+            End Using
+            MessageBox.Show("Report exported successfully.")
+        Catch ex As Exception
+            MessageBox.Show("Error exporting report: " & ex.Message)
+        End Try
     End Sub
 
     'Dispose overrides dispose to clean up the component list.

@@ -143,13 +143,13 @@ Public Class Form4
                         updateCmd.Parameters.AddWithValue("@CLASSNAME", row.Cells(6).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@CYCLE", row.Cells(7).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@SUBJECT", row.Cells(8).FormattedValue.ToString())
-                        ' Val reads only the leading number, so "12 books" gives 12 and text with
-                        ' no leading digits gives 0. Its result is a Double.
-                        updateCmd.Parameters.AddWithValue("@LEARNERS", Val(row.Cells(9).Value))
-                        updateCmd.Parameters.AddWithValue("@TOTAL", Val(row.Cells(10).Value))
-                        updateCmd.Parameters.AddWithValue("@GOOD", Val(row.Cells(11).Value))
-                        updateCmd.Parameters.AddWithValue("@TORN", Val(row.Cells(12).Value))
-                        updateCmd.Parameters.AddWithValue("@NEED", Val(row.Cells(13).Value))
+                        ' Val reads only the leading number, so "12 books" gives 12, and text with
+                        ' no leading digits or a blank cell gives 0. Its result is a Double.
+                        updateCmd.Parameters.AddWithValue("@LEARNERS", Val(row.Cells(9).Value?.ToString()))
+                        updateCmd.Parameters.AddWithValue("@TOTAL", Val(row.Cells(10).Value?.ToString()))
+                        updateCmd.Parameters.AddWithValue("@GOOD", Val(row.Cells(11).Value?.ToString()))
+                        updateCmd.Parameters.AddWithValue("@TORN", Val(row.Cells(12).Value?.ToString()))
+                        updateCmd.Parameters.AddWithValue("@NEED", Val(row.Cells(13).Value?.ToString()))
 
 
                         ' Access Date fields
@@ -197,11 +197,11 @@ Public Class Form4
                         insertCmd.Parameters.AddWithValue("@CLASSNAME", row.Cells(6).Value?.ToString())
                         insertCmd.Parameters.AddWithValue("@CYCLE", row.Cells(7).Value?.ToString())
                         insertCmd.Parameters.AddWithValue("@SUBJECT", row.Cells(8).FormattedValue.ToString())
-                        insertCmd.Parameters.AddWithValue("@LEARNERS", Val(row.Cells(9).Value))
-                        insertCmd.Parameters.AddWithValue("@TOTAL", Val(row.Cells(10).Value))
-                        insertCmd.Parameters.AddWithValue("@GOOD", Val(row.Cells(11).Value))
-                        insertCmd.Parameters.AddWithValue("@TORN", Val(row.Cells(12).Value))
-                        insertCmd.Parameters.AddWithValue("@NEED", Val(row.Cells(13).Value))
+                        insertCmd.Parameters.AddWithValue("@LEARNERS", Val(row.Cells(9).Value?.ToString()))
+                        insertCmd.Parameters.AddWithValue("@TOTAL", Val(row.Cells(10).Value?.ToString()))
+                        insertCmd.Parameters.AddWithValue("@GOOD", Val(row.Cells(11).Value?.ToString()))
+                        insertCmd.Parameters.AddWithValue("@TORN", Val(row.Cells(12).Value?.ToString()))
+                        insertCmd.Parameters.AddWithValue("@NEED", Val(row.Cells(13).Value?.ToString()))
 
 
                         ' Access Date fields

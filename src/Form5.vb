@@ -30,17 +30,17 @@ Public Class Form5
 
             If Not Directory.Exists(backupFolder) Then Directory.CreateDirectory(backupFolder)
 
-            Dim fileName = Path.GetFileName(dbPath)
-            ' The staging copy keeps the database's own file name, so any file of that name
-            ' already in the folder is overwritten.
-            Dim tempPath = Path.Combine(backupFolder, fileName)
-            File.Copy(dbPath, tempPath, True)
-
             Dim inputName As String = TextBox1.Text.Trim()
             If String.IsNullOrWhiteSpace(inputName) Then
                 MessageBox.Show("Please enter a backup name.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End If
+
+            Dim fileName = Path.GetFileName(dbPath)
+            ' The staging copy keeps the database's own file name, so any file of that name
+            ' already in the folder is overwritten.
+            Dim tempPath = Path.Combine(backupFolder, fileName)
+            File.Copy(dbPath, tempPath, True)
 
             Dim timestamp As String = DateTime.Now.ToString("yyyy-MM-dd_HH-mm-ss")
             ' The timestamp has one-second resolution. A second backup with the same name in the
@@ -77,6 +77,10 @@ Public Class Form5
         CheckedListBox1.Items.Clear()
 
         Dim backupFolder As String = "C:\Backup"
+        If Not Directory.Exists(backupFolder) Then
+            MessageBox.Show("The directory does not exist: " & backupFolder)
+            Return
+        End If
 
         ' Every file in the folder is listed, not only .mdb files.
         Dim files() As String = Directory.GetFiles(backupFolder)

@@ -33,14 +33,7 @@ Public Class Form6
                 Directory.CreateDirectory(backupFolder)
             End If
 
-            ' 3. Copy original MDB to backup folder temporarily
-            Dim originalFileName As String = Path.GetFileName(hstbPath) ' hboek.mdb
-            ' The temporary copy keeps the name hboek.mdb, and each backup overwrites it before it
-            ' is renamed.
-            Dim tempBackupPath As String = Path.Combine(backupFolder, originalFileName)
-            File.Copy(hstbPath, tempBackupPath, True)
-
-            ' 4. Get user-typed backup name
+            ' 3. Get user-typed backup name
             Dim typedName As String = txtBackup.Text.Trim()
 
             ' 🚨 If textbox is empty, show error
@@ -48,6 +41,13 @@ Public Class Form6
                 MessageBox.Show("Please enter a backup name.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
+
+            ' 4. Copy original MDB to backup folder temporarily
+            Dim originalFileName As String = Path.GetFileName(hstbPath) ' hboek.mdb
+            ' The temporary copy keeps the name hboek.mdb, and each backup overwrites it before it
+            ' is renamed.
+            Dim tempBackupPath As String = Path.Combine(backupFolder, originalFileName)
+            File.Copy(hstbPath, tempBackupPath, True)
 
             ' 5. Create timestamp
             Dim timestamp As String = DateTime.Now.ToString("yyyyMMdd_HHmmss")
@@ -176,7 +176,11 @@ Public Class Form6
         CheckedListBox1.Items.Clear() ' Empty it first
 
         Dim backupFolder As String = "C:\Backup\LEARNERS"
-        ' GetFiles throws if the folder does not exist, so Make folder or Backup has to run first.
+        ' Until Make folder or Backup has made the folder, there is nothing to list.
+        If Not Directory.Exists(backupFolder) Then
+            MessageBox.Show("The directory does not exist: " & backupFolder)
+            Return
+        End If
         Dim backupFiles() As String = Directory.GetFiles(backupFolder)
 
         For Each file In backupFiles

@@ -99,7 +99,13 @@ Public Class Form7
         Dim selectedClassname As String = cmbclassname.Text.Trim()
 
         ' ========== Fetch data ==========
-        Dim allStudents As DataTable = GetFilteredData(selectedPhase, selectedGrade, selectedClassname)
+        Dim allStudents As DataTable
+        Try
+            allStudents = GetFilteredData(selectedPhase, selectedGrade, selectedClassname)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message & vbCrLf & ex.InnerException?.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
 
         ' ========== Check for data ==========
         If allStudents.Rows.Count = 0 Then

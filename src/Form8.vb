@@ -249,9 +249,11 @@ Public Class Form8
     End Sub
     ''' <summary>
     ''' Every 5 seconds the grid gets a fresh copy of all rows. A search stops it until
-    ''' searchTimer's 10 seconds run out, and it keeps running while this form is hidden.
+    ''' searchTimer's 10 seconds run out. While this form is hidden or a cell is being edited, a
+    ''' tick reloads nothing, and the next tick after that reloads again.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If Not Visible OrElse DataGridView1.IsCurrentCellInEditMode Then Exit Sub
         LoadData()
     End Sub
     Private Sub StopTimer()
@@ -335,9 +337,9 @@ Public Class Form8
                     Exit Sub
                 End If
 
-                ' Rows are written one at a time on one connection with no transaction. If one
-                ' insert fails, the rows written before it stay in the table and the catch reports
-                ' only the error.
+                ' Rows are written in one transaction. If one insert fails, closing the connection
+                ' undoes the rows written before it, and the catch reports the error.
+                Dim transaction As OleDbTransaction = conn.BeginTransaction()
                 For i As Integer = 0 To CheckedListBox1.CheckedItems.Count - 1
                     Dim subject As String = CheckedListBox1.CheckedItems(i)?.ToString()
 
@@ -352,7 +354,7 @@ Public Class Form8
                     ' touches only one of these rows.
                     Dim uniqueID As String = If(i = 0, baseID, $"{baseID}-{i}")
                     Dim insertQuery As String = "INSERT INTO Table2 (ID, LEARNER, PHASE,GRADE, CLASSNAME, SUBJECT, CEMIS, TEXTBOOK, NUM, Q1, LQ1, DQ1, Q2, LQ2, DQ2, Q3, LQ3, DQ3, Q4, LQ4, DQ4, ISSUED, RETURN) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
-                    Using cmd As New OleDbCommand(insertQuery, conn)
+                    Using cmd As New OleDbCommand(insertQuery, conn, transaction)
                         ' OleDb binds "?" placeholders by position and ignores these names, so the
                         ' Add calls must stay in the same order as the column list.
                         cmd.Parameters.AddWithValue("ID", uniqueID)
@@ -398,10 +400,13 @@ Public Class Form8
                         cmd.ExecuteNonQuery()
                     End Using
                 Next
+                transaction.Commit()
                 MessageBox.Show("✅ Records inserted successfully.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Using
         Catch ex As Exception
             MessageBox.Show("❌ Error inserting record: " & ex.Message, "Database Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Nothing was written, so the typed values stay on screen for correction.
+            Exit Sub
         End Try
         Binding_data()
         ClearAllFields()
@@ -555,8 +560,9 @@ Public Class Form8
         Else
             txtreturn.Text = ""
         End If
-        ' The fields are copied before this reload replaces the grid's data source.
-        Binding_data()
+        ' The fields are copied before this reload replaces the grid's data source. While a
+        ' search result is shown, it stays until searchTimer brings the full list back.
+        If Not searchTimer.Enabled Then Binding_data()
 
     End Sub
     Private Sub OnlyAllow0or1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQ1.KeyPress, txtQ2.KeyPress, txtQ3.KeyPress, txtQ4.KeyPress,
@@ -656,8 +662,8 @@ Public Class Form8
             Dim selectedPhase As String = cmbPhase.SelectedItem.ToString()
             CheckedListBox1.Items.Clear()
             ' The phase text is matched exactly and case-sensitively, without the trim and
-            ' upper-casing the other handler applies. Any other value leaves the checked list
-            ' empty.
+            ' upper-casing the other handler applies. GET and FET offer the subjects that the
+            ' other handler, which runs first, has put in cmbSubject.
             If selectedPhase = "IP" Then
                 CheckedListBox1.Items.AddRange(IPSubjects.ToArray())
             ElseIf selectedPhase = "FP" Then
@@ -665,6 +671,8 @@ Public Class Form8
 
             ElseIf selectedPhase = "SP" Then
                 CheckedListBox1.Items.AddRange(SPSubjects.ToArray())
+            Else
+                CheckedListBox1.Items.AddRange(cmbSubject.Items.Cast(Of Object)().ToArray())
             End If
         Else
             CheckedListBox1.Items.Clear()
@@ -741,51 +749,57 @@ Public Class Form8
         If sfd.ShowDialog() = DialogResult.OK Then
             ' A4 is turned to landscape, with 20-point margins on every side.
             Dim doc As New Document(PageSize.A4.Rotate(), 20, 20, 20, 20)
-            PdfWriter.GetInstance(doc, New FileStream(sfd.FileName, FileMode.Create))
-            doc.Open()
+            Try
+                Using stream As New FileStream(sfd.FileName, FileMode.Create)
+                    PdfWriter.GetInstance(doc, stream)
+                    doc.Open()
 
-            Dim headerFont = FontFactory.GetFont("Helvetica-Bold", 16)
-            Dim headerPara As New Paragraph("Learner List Report", headerFont)
-            headerPara.Alignment = Element.ALIGN_CENTER
-            doc.Add(headerPara)
+                    Dim headerFont = FontFactory.GetFont("Helvetica-Bold", 16)
+                    Dim headerPara As New Paragraph("Learner List Report", headerFont)
+                    headerPara.Alignment = Element.ALIGN_CENTER
+                    doc.Add(headerPara)
 
-            Dim schoolName As String = GetSchoolName()
-            Dim schoolNameFont = FontFactory.GetFont("Helvetica-Bold", 12)
-            Dim schoolParagraph As New Paragraph(schoolName, schoolNameFont)
-            schoolParagraph.Alignment = Element.ALIGN_CENTER
-            doc.Add(schoolParagraph)
+                    Dim schoolName As String = GetSchoolName()
+                    Dim schoolNameFont = FontFactory.GetFont("Helvetica-Bold", 12)
+                    Dim schoolParagraph As New Paragraph(schoolName, schoolNameFont)
+                    schoolParagraph.Alignment = Element.ALIGN_CENTER
+                    doc.Add(schoolParagraph)
 
-            doc.Add(New Paragraph("Generated: " & DateTime.Now.ToString()))
-            doc.Add(New Paragraph(" "))
+                    doc.Add(New Paragraph("Generated: " & DateTime.Now.ToString()))
+                    doc.Add(New Paragraph(" "))
 
-            ' The table has six columns, so the six header cells below form the first row and
-            ' every data row must add exactly six cells.
-            Dim table As New PdfPTable(6)
-            table.WidthPercentage = 100
-            table.AddCell("ID")
-            table.AddCell("Learner")
-            table.AddCell("Phase")
-            table.AddCell("Grade")
-            table.AddCell("ClassName")
-            table.AddCell("CEMIS")
+                    ' The table has six columns, so the six header cells below form the first row and
+                    ' every data row must add exactly six cells.
+                    Dim table As New PdfPTable(6)
+                    table.WidthPercentage = 100
+                    table.AddCell("ID")
+                    table.AddCell("Learner")
+                    table.AddCell("Phase")
+                    table.AddCell("Grade")
+                    table.AddCell("ClassName")
+                    table.AddCell("CEMIS")
 
-            ' This exports whatever the grid currently holds, so a search result on screen gives a
-            ' filtered list.
-            For Each row As DataGridViewRow In DataGridView1.Rows
-                If Not row.IsNewRow Then
-                    table.AddCell(row.Cells(0).Value.ToString())
-                    table.AddCell(row.Cells(1).Value.ToString())
-                    table.AddCell(row.Cells(2).Value.ToString())
-                    table.AddCell(row.Cells(3).Value.ToString())
-                    table.AddCell(row.Cells(4).Value.ToString())
-                    ' Index 5 is SUBJECT and is left out. Index 6 is CEMIS.
-                    table.AddCell(row.Cells(6).Value.ToString())
-                End If
-            Next
+                    ' This exports whatever the grid currently holds, so a search result on screen gives a
+                    ' filtered list.
+                    For Each row As DataGridViewRow In DataGridView1.Rows
+                        If Not row.IsNewRow Then
+                            table.AddCell(row.Cells(0).Value.ToString())
+                            table.AddCell(row.Cells(1).Value.ToString())
+                            table.AddCell(row.Cells(2).Value.ToString())
+                            table.AddCell(row.Cells(3).Value.ToString())
+                            table.AddCell(row.Cells(4).Value.ToString())
+                            ' Index 5 is SUBJECT and is left out. Index 6 is CEMIS.
+                            table.AddCell(row.Cells(6).Value.ToString())
+                        End If
+                    Next
 
-            doc.Add(table)
-            doc.Close()
-            MessageBox.Show("Learner list exported successfully!", "Export Complete")
+                    doc.Add(table)
+                    doc.Close()
+                End Using
+                MessageBox.Show("Learner list exported successfully!", "Export Complete")
+            Catch ex As Exception
+                MessageBox.Show("Error exporting learner list: " & ex.Message, "Export Error")
+            End Try
         End If
     End Sub
 End Class

@@ -225,20 +225,18 @@ Public Class Form9
                 ' Get ID value and prepare for the insert or update statement
                 Dim idValue As String = row.Cells(0).Value?.ToString()?.Trim()
 
-                ' ✅ Check if record exists in the Access database based on ID
-                Dim checkCmd As New OleDbCommand("SELECT COUNT(*) FROM Table2 WHERE ID = ?", conn)
-                ' OLE DB binds "?" placeholders by position, not by name, so each parameter must
-                ' be added in the order its "?" appears in the SQL.
-                checkCmd.Parameters.AddWithValue("?", idValue)
-
-                ' This lookup sits outside the Try, so an exception here is not counted in
-                ' errorCount. It leaves the handler before any summary is shown.
-                Dim exists As Integer = CInt(checkCmd.ExecuteScalar())
-
-                ' A failing insert or update is counted and coloured red, then the loop moves on
-                ' to the next row. The colours are only seen while the summary box is open,
-                ' because the grid is cleared right after it closes.
+                ' A failing lookup, insert or update is counted and coloured red, then the loop
+                ' moves on to the next row. The colours are only seen while the summary box is
+                ' open, because the grid is cleared right after it closes.
                 Try
+                    ' ✅ Check if record exists in the Access database based on ID
+                    Dim checkCmd As New OleDbCommand("SELECT COUNT(*) FROM Table2 WHERE ID = ?", conn)
+                    ' OLE DB binds "?" placeholders by position, not by name, so each parameter
+                    ' must be added in the order its "?" appears in the SQL.
+                    checkCmd.Parameters.AddWithValue("?", idValue)
+
+                    Dim exists As Integer = CInt(checkCmd.ExecuteScalar())
+
                     If exists > 0 Then
                         ' --- Update existing record based on ID ---
                         Dim updateQuery As String = "UPDATE Table2 SET [LEARNER]=?, [PHASE]=?, [GRADE]=?, [CLASSNAME]=?, " &

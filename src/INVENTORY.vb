@@ -71,7 +71,13 @@ Public Class INVENTORY
 
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
         Dim selectedCycle As String = cmbCycle.Text.Trim()
-        Dim filteredData As DataTable = GetFilteredData(selectedCycle)
+        Dim filteredData As DataTable
+        Try
+            filteredData = GetFilteredData(selectedCycle)
+        Catch ex As Exception
+            MessageBox.Show("Error loading data: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
         ' Returning here leaves the previously rendered report in the viewer untouched.
         If filteredData Is Nothing OrElse filteredData.Rows.Count = 0 Then
             MessageBox.Show("No data found for the selected cycle.", "No Data", MessageBoxButtons.OK, MessageBoxIcon.Information)

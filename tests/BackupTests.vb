@@ -15,6 +15,8 @@ Public Class BackupTests
                      Dim backup As New Form5()
                      backup.Show()
                      Assert.Equal("The directory does not exist: C:\Backup", dialogs.Last)
+                     backup.btnBackup2.PerformClick()
+                     Assert.Equal({"The directory does not exist: C:\Backup", "The directory does not exist: C:\Backup"}, dialogs.Said)
                      backup.btnMakeNewFFolder.PerformClick()
                      Assert.Equal("Folder created successfully", dialogs.Last)
 
@@ -61,6 +63,8 @@ Public Class BackupTests
                  Using dialogs As New Dialogs()
                      Dim backup As New Form6()
                      backup.Show()
+                     backup.btnBackup2.PerformClick()
+                     Assert.Equal("The directory does not exist: C:\Backup\LEARNERS", dialogs.Last)
                      backup.btnMakeNewFFolder.PerformClick()
                      Assert.Equal("Folder created successfully", dialogs.Last)
 

@@ -41,6 +41,8 @@ Public Class LearnerTests
                      screen.btninsert.PerformClick()
                      Assert.Equal("⚠️ Please enter an ID before inserting.", dialogs.Last)
 
+                     screen.cmbPhase.SelectedItem = "GET"
+                     Assert.Contains("Mathematics", screen.CheckedListBox1.Items.Cast(Of String)())
                      screen.txtid.Text = "105"
                      screen.txtLearner.Text = "Dan Brown"
                      screen.cmbPhase.SelectedItem = "SP"
@@ -59,9 +61,19 @@ Public Class LearnerTests
                      screen.txtLQ2.Text = "0"
                      screen.btninsert.PerformClick()
                      Assert.Equal("✅ Records inserted successfully.", dialogs.Last)
+
+                     Learners("INSERT INTO Table2 (ID) VALUES ('106-1')")
+                     screen.txtid.Text = "106"
+                     screen.cmbPhase.SelectedItem = "FP"
+                     screen.CheckedListBox1.SetItemChecked(0, True)
+                     screen.CheckedListBox1.SetItemChecked(4, True)
+                     screen.btninsert.PerformClick()
+                     Assert.StartsWith("❌ Error inserting record: ", dialogs.Last)
+                     Assert.Equal("106", screen.txtid.Text)
                  End Using
                  Assert.Equal({({"105", "Dan Brown", "SP", "Home_Language", "1"}), ({"105-1", "Dan Brown", "SP", "Mathematics", "1"})},
                               Learners("SELECT ID, LEARNER, PHASE, SUBJECT, Q1 FROM Table2 WHERE LEARNER = 'Dan Brown' ORDER BY ID"))
+                 Assert.Empty(Learners("SELECT ID FROM Table2 WHERE ID = '106'"))
                  Assert.Equal(5, screen.DataGridView1.Rows.Count)
              End Sub)
     End Sub
@@ -168,6 +180,11 @@ Public Class LearnerTests
                  For Each expected In {"Learner List Report", "Greenfield High", "Ann Smith", "Cara Lee", "C300"}
                      Assert.Contains("(" & expected & ")", text)
                  Next
+
+                 Using dialogs As New Dialogs(Path.Combine(Path.GetTempPath(), "no-such-folder", "learners.pdf"))
+                     screen.btnExport.PerformClick()
+                     Assert.StartsWith("Error exporting learner list: ", dialogs.Last)
+                 End Using
              End Sub)
     End Sub
 
@@ -186,6 +203,22 @@ Public Class LearnerTests
                          Raise(screen.DataGridView1, "CellValidating", allowed)
                          Assert.False(allowed.Cancel)
                      Next
+                     Assert.Single(dialogs.Said)
+
+                     ' A tick keeps a cell that is being edited, and reloads nothing while the screen is hidden.
+                     Dim tick = Sub() GetType(Form8).GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, {Nothing, EventArgs.Empty})
+                     screen.DataGridView1.CurrentCell = screen.DataGridView1.Rows(0).Cells(9)
+                     screen.DataGridView1.BeginEdit(True)
+                     tick()
+                     Assert.True(screen.DataGridView1.IsCurrentCellInEditMode)
+                     screen.DataGridView1.EndEdit()
+                     screen.Hide()
+                     Learners("INSERT INTO Table2 (ID) VALUES ('L4')")
+                     tick()
+                     Assert.Equal(3, screen.DataGridView1.Rows.Count)
+                     screen.Show()
+                     tick()
+                     Assert.Equal(4, screen.DataGridView1.Rows.Count)
                      Assert.Single(dialogs.Said)
                  End Using
              End Sub)

@@ -236,6 +236,13 @@ Public Class RegisterTests
                      Assert.Equal("1 record(s) deleted.", dialogs.Last)
                      Assert.Equal({"T2"}, Textbooks("SELECT ID FROM Table1").Select(Function(r) r(0)))
                      Assert.Equal("", register.txtDeleteCycle.Text)
+
+                     register.Timer1.Stop()
+                     File.Delete(Path.Combine(DataFolder, "handboek.mdb"))
+                     register.txtDeleteCycle.Text = "2026"
+                     register.btnDeleteCycle.PerformClick()
+                     Assert.Equal("Error deleting records: handboek.mdb not found", dialogs.Last)
+                     Assert.Equal("2026", register.txtDeleteCycle.Text)
                  End Using
              End Sub)
     End Sub
@@ -254,6 +261,11 @@ Public Class RegisterTests
                  For Each expected In {"Home Language and Mathematics Textbook Report", "Greenfield High", "Home Language", "Mathematics", "GRADE 08", "Total Textbooks: 28", "Total Shortage: -2", "Total Textbooks: 53"}
                      Assert.Contains("(" & expected & ")", text)
                  Next
+
+                 Using dialogs As New Dialogs(Path.Combine(Path.GetTempPath(), "no-such-folder", "report.pdf"))
+                     register.btnExport.PerformClick()
+                     Assert.StartsWith("Error exporting report: ", dialogs.Last)
+                 End Using
              End Sub)
     End Sub
 

@@ -71,6 +71,10 @@ Public Class ReportTests
                      Assert.Equal({"T1"}, view.Rows)
                      Assert.Contains("SchoolName: Greenfield High", view.Heading)
                      Assert.Contains("GRADE: GRADE 08", view.Heading)
+
+                     File.Delete(Path.Combine(DataFolder, "handboek.mdb"))
+                     report.btnGenerateReport.PerformClick()
+                     Assert.StartsWith("Error fetching filtered data.", dialogs.Last)
                  End Using
              End Sub)
     End Sub
@@ -91,6 +95,10 @@ Public Class ReportTests
                      Assert.Equal({"T2"}, view.Rows)
                      Assert.Contains("CYCLE: 2026", view.Heading)
                      Assert.Contains("SchoolName: Greenfield High", view.Heading)
+
+                     File.Delete(Path.Combine(DataFolder, "handboek.mdb"))
+                     report.btnGenerate.PerformClick()
+                     Assert.StartsWith("Error loading data: ", dialogs.Last)
                  End Using
              End Sub)
     End Sub

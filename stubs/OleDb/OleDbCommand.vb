@@ -62,6 +62,11 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
+        ' SQLite runs every command of the connection inside the transaction that it has open.
+        Public Sub New(commandText As String, connection As OleDbConnection, transaction As OleDbTransaction)
+            Me.New(commandText, connection)
+        End Sub
+
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameterCollection()

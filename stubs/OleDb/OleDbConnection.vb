@@ -53,6 +53,18 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    Public Class OleDbTransaction
+        Private ReadOnly connection As OleDbConnection
+
+        Friend Sub New(connection As OleDbConnection)
+            Me.connection = connection
+        End Sub
+
+        Public Sub Commit()
+            connection.Execute("COMMIT", {})
+        End Sub
+    End Class
+
     Public Class OleDbConnection
         Implements IDisposable
 
@@ -131,6 +143,12 @@ Namespace Global.System.Data.OleDb
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
         End Sub
+
+        ' Closing the connection before Commit undoes what the transaction wrote, as in Access.
+        Public Function BeginTransaction() As OleDbTransaction
+            Execute("BEGIN", {})
+            Return New OleDbTransaction(Me)
+        End Function
 
         Public Function GetSchema(collectionName As String) As DataTable
             Return Query("SELECT name AS TABLE_NAME FROM sqlite_master WHERE type = 'table' ORDER BY name", {})

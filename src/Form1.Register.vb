@@ -427,7 +427,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Exit the application
         If MessageBox.Show("Are you sure you want to exit system", "EXIT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' If user clicks Yes, exit the application
@@ -577,7 +577,7 @@ Partial Public Class Form1
         txttorn.ReadOnly = True
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Enable read-only controls for calculation
         txtneed.ReadOnly = False
         txttorn.ReadOnly = False

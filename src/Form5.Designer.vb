@@ -27,8 +27,8 @@ Partial Class Form5
         Me.btnRestore = New System.Windows.Forms.Button()
         Me.btnHome = New System.Windows.Forms.Button()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
-        Me.btnMakeNewFFolder = New System.Windows.Forms.Button()
-        Me.btnBackup2 = New System.Windows.Forms.Button()
+        Me.btnMakeNewFolder = New System.Windows.Forms.Button()
+        Me.btnBackups = New System.Windows.Forms.Button()
         Me.btnRemove = New System.Windows.Forms.Button()
         Me.CheckedListBox1 = New System.Windows.Forms.CheckedListBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
@@ -78,29 +78,29 @@ Partial Class Form5
         Me.btnHome.Text = "HOME"
         Me.btnHome.UseVisualStyleBackColor = False
         '
-        'btnMakeNewFFolder
+        'btnMakeNewFolder
         '
-        Me.btnMakeNewFFolder.BackColor = System.Drawing.Color.Yellow
-        Me.btnMakeNewFFolder.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnMakeNewFFolder.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnMakeNewFFolder.Location = New System.Drawing.Point(97, 132)
-        Me.btnMakeNewFFolder.Name = "btnMakeNewFFolder"
-        Me.btnMakeNewFFolder.Size = New System.Drawing.Size(115, 72)
-        Me.btnMakeNewFFolder.TabIndex = 7
-        Me.btnMakeNewFFolder.Text = "Make folder"
-        Me.btnMakeNewFFolder.UseVisualStyleBackColor = False
+        Me.btnMakeNewFolder.BackColor = System.Drawing.Color.Yellow
+        Me.btnMakeNewFolder.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnMakeNewFolder.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnMakeNewFolder.Location = New System.Drawing.Point(97, 132)
+        Me.btnMakeNewFolder.Name = "btnMakeNewFolder"
+        Me.btnMakeNewFolder.Size = New System.Drawing.Size(115, 72)
+        Me.btnMakeNewFolder.TabIndex = 7
+        Me.btnMakeNewFolder.Text = "Make folder"
+        Me.btnMakeNewFolder.UseVisualStyleBackColor = False
         '
-        'btnBackup2
+        'btnBackups
         '
-        Me.btnBackup2.BackColor = System.Drawing.Color.Yellow
-        Me.btnBackup2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBackup2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnBackup2.Location = New System.Drawing.Point(614, 442)
-        Me.btnBackup2.Name = "btnBackup2"
-        Me.btnBackup2.Size = New System.Drawing.Size(115, 72)
-        Me.btnBackup2.TabIndex = 11
-        Me.btnBackup2.Text = "Backups"
-        Me.btnBackup2.UseVisualStyleBackColor = False
+        Me.btnBackups.BackColor = System.Drawing.Color.Yellow
+        Me.btnBackups.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBackups.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnBackups.Location = New System.Drawing.Point(614, 442)
+        Me.btnBackups.Name = "btnBackups"
+        Me.btnBackups.Size = New System.Drawing.Size(115, 72)
+        Me.btnBackups.TabIndex = 11
+        Me.btnBackups.Text = "Backups"
+        Me.btnBackups.UseVisualStyleBackColor = False
         '
         'btnRemove
         '
@@ -194,8 +194,8 @@ Partial Class Form5
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.CheckedListBox1)
         Me.Controls.Add(Me.btnRemove)
-        Me.Controls.Add(Me.btnBackup2)
-        Me.Controls.Add(Me.btnMakeNewFFolder)
+        Me.Controls.Add(Me.btnBackups)
+        Me.Controls.Add(Me.btnMakeNewFolder)
         Me.Controls.Add(Me.btnHome)
         Me.Controls.Add(Me.btnRestore)
         Me.Controls.Add(Me.btnBackup)
@@ -215,8 +215,8 @@ Partial Class Form5
     Friend WithEvents btnRestore As Button
     Friend WithEvents btnHome As Button
     Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
-    Friend WithEvents btnMakeNewFFolder As Button
-    Friend WithEvents btnBackup2 As Button
+    Friend WithEvents btnMakeNewFolder As Button
+    Friend WithEvents btnBackups As Button
     Friend WithEvents btnRemove As Button
     Friend WithEvents CheckedListBox1 As CheckedListBox
     Friend WithEvents TextBox1 As TextBox

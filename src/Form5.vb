@@ -18,7 +18,7 @@ Public Class Form5
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnHome.Click
+    Private Sub btnHome_Click(sender As Object, e As EventArgs) Handles btnHome.Click
         Form1.Show()
     End Sub
 
@@ -61,7 +61,7 @@ Public Class Form5
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnMakeNewFFolder.Click
+    Private Sub btnMakeNewFolder_Click(sender As Object, e As EventArgs) Handles btnMakeNewFolder.Click
         Dim folderPath As String = "C:\Backup"
 
 
@@ -73,7 +73,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnBackup2.Click
+    Private Sub btnBackups_Click(sender As Object, e As EventArgs) Handles btnBackups.Click
         CheckedListBox1.Items.Clear()
 
         Dim backupFolder As String = "C:\Backup"
@@ -90,7 +90,7 @@ Public Class Form5
         Next
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
+    Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
         ' The loop runs backwards because RemoveAt shifts the indices of later items.
         For i As Integer = CheckedListBox1.Items.Count - 1 To 0 Step -1
             If CheckedListBox1.GetItemChecked(i) Then

@@ -4,7 +4,7 @@ Imports System.IO
 Public Class Form6
 
     ' ✅ Make New Folder Button
-    Private Sub btnMakeNewFFolder_Click(sender As Object, e As EventArgs) Handles btnMakeNewFFolder.Click
+    Private Sub btnMakeNewFolder_Click(sender As Object, e As EventArgs) Handles btnMakeNewFolder.Click
         Dim folderPath As String = "C:\Backup\LEARNERS"
 
         If Not Directory.Exists(folderPath) Then
@@ -172,7 +172,7 @@ Public Class Form6
     End Sub
 
     ' ✅ Backup2 Button
-    Private Sub btnBackup2_Click(sender As Object, e As EventArgs) Handles btnBackup2.Click
+    Private Sub btnBackups_Click(sender As Object, e As EventArgs) Handles btnBackups.Click
         CheckedListBox1.Items.Clear() ' Empty it first
 
         Dim backupFolder As String = "C:\Backup\LEARNERS"

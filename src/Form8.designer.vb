@@ -94,7 +94,7 @@ Partial Class Form8
         Me.txtDQ3 = New System.Windows.Forms.TextBox()
         Me.txtDQ4 = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.BAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BACKToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
         Me.btnissued = New System.Windows.Forms.Button()
         Me.txtissued = New System.Windows.Forms.TextBox()
@@ -752,18 +752,18 @@ Partial Class Form8
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BAToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BACKToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1272, 24)
         Me.MenuStrip1.TabIndex = 97
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'BAToolStripMenuItem
+        'BACKToolStripMenuItem
         '
-        Me.BAToolStripMenuItem.Name = "BAToolStripMenuItem"
-        Me.BAToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
-        Me.BAToolStripMenuItem.Text = "BACK"
+        Me.BACKToolStripMenuItem.Name = "BACKToolStripMenuItem"
+        Me.BACKToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
+        Me.BACKToolStripMenuItem.Text = "BACK"
         '
         'DateTimePicker1
         '
@@ -1101,7 +1101,7 @@ Partial Class Form8
     Friend WithEvents Table2TableAdapter2 As TEXTBOOK.hboekDataSetTableAdapters.Table2TableAdapter
     Friend WithEvents TEXTBNUMDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents BAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BACKToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents btnissued As System.Windows.Forms.Button
     Friend WithEvents txtissued As System.Windows.Forms.TextBox

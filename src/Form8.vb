@@ -40,7 +40,7 @@ Public Class Form8
         End Try
 
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         If MessageBox.Show("Are you sure you want to exit system", "EXIT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Application.Exit ends the whole program, not only this form.
             Application.Exit()
@@ -84,7 +84,7 @@ Public Class Form8
         Form6.Show()
     End Sub
 
-    Private Sub cmbphase_SelectedIndexChanged1(sender As Object, e As EventArgs) Handles cmbPhase.SelectedIndexChanged
+    Private Sub FillPhaseLists(sender As Object, e As EventArgs) Handles cmbPhase.SelectedIndexChanged
         cmbGrade.Items.Clear()
         cmbSubject.Items.Clear()
         cmbClassname.Items.Clear()
@@ -480,7 +480,7 @@ Public Class Form8
         Timer1.Start()
 
     End Sub
-    Private Sub BAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BAToolStripMenuItem.Click
+    Private Sub BACKToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BACKToolStripMenuItem.Click
         Form1.Show()
         Me.Close()
     End Sub
@@ -655,7 +655,7 @@ Public Class Form8
     End Sub
 
     ''' <summary>
-    ''' This runs on the same event as cmbphase_SelectedIndexChanged1.
+    ''' This runs on the same event as FillPhaseLists.
     ''' </summary>
     Private Sub cmbPhase_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPhase.SelectedIndexChanged
         If cmbPhase.SelectedItem IsNot Nothing Then

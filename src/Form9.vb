@@ -301,7 +301,7 @@ Public Class Form9
         DataGridView1.Rows.Clear()
     End Sub
 
-    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Get screen work area (excluding taskbar)
         Dim workArea = Screen.PrimaryScreen.WorkingArea
 

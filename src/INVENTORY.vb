@@ -28,7 +28,7 @@ Public Class INVENTORY
         End Try
         Return value
     End Function
-    Private Sub INVETORY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub INVENTORY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cmbCycle.Items.Clear()
         ' Add years dynamically (starting year and the next 49 years)
         Dim currentYear As Integer = 2025
@@ -62,7 +62,7 @@ Public Class INVENTORY
         Me.Close()
     End Sub
 
-    Private Sub EXITToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles EXITToolStripMenuItem.Click
+    Private Sub EXITToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EXITToolStripMenuItem.Click
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to exit system", "EXIT", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
             Application.Exit()

@@ -69,7 +69,7 @@ Public Class Raport2
         End If
     End Sub
 
-    Private Sub BACKToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles BACKToolStripMenuItem.Click
+    Private Sub BACKToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BACKToolStripMenuItem.Click
         ' Closing disposes this form, so the next opening loads the rows and school name again.
         Me.Close()
         Form2.Show()

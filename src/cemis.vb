@@ -34,7 +34,7 @@ Public Class cemis
         Return schoolName
     End Function
 
-    Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub cemis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
             Dim dbPath As String = Path.Combine(

@@ -15,9 +15,9 @@ Public Class BackupTests
                      Dim backup As New Form5()
                      backup.Show()
                      Assert.Equal("The directory does not exist: C:\Backup", dialogs.Last)
-                     backup.btnBackup2.PerformClick()
+                     backup.btnBackups.PerformClick()
                      Assert.Equal({"The directory does not exist: C:\Backup", "The directory does not exist: C:\Backup"}, dialogs.Said)
-                     backup.btnMakeNewFFolder.PerformClick()
+                     backup.btnMakeNewFolder.PerformClick()
                      Assert.Equal("Folder created successfully", dialogs.Last)
 
                      backup.btnBackup.PerformClick()
@@ -27,7 +27,7 @@ Public Class BackupTests
                      Assert.StartsWith("✅ Backup created successfully as term1_", dialogs.Last)
 
                      File.Copy(Path.Combine(DataFolder, "hboek.mdb"), Path.Combine("C:\Backup", "learners.mdb"))
-                     backup.btnBackup2.PerformClick()
+                     backup.btnBackups.PerformClick()
                      Dim saved As String = ItemsOf(backup.CheckedListBox1).Single(Function(n) n.StartsWith("term1_"))
                      Assert.Contains("learners.mdb", ItemsOf(backup.CheckedListBox1))
 
@@ -63,9 +63,9 @@ Public Class BackupTests
                  Using dialogs As New Dialogs()
                      Dim backup As New Form6()
                      backup.Show()
-                     backup.btnBackup2.PerformClick()
+                     backup.btnBackups.PerformClick()
                      Assert.Equal("The directory does not exist: C:\Backup\LEARNERS", dialogs.Last)
-                     backup.btnMakeNewFFolder.PerformClick()
+                     backup.btnMakeNewFolder.PerformClick()
                      Assert.Equal("Folder created successfully", dialogs.Last)
 
                      backup.btnBackup.PerformClick()
@@ -75,7 +75,7 @@ Public Class BackupTests
                      Assert.StartsWith("✅ Backup created successfully as term1_", dialogs.Last)
 
                      Sql(Path.Combine("C:\Backup\LEARNERS", "textbooks.mdb"), "CREATE TABLE Table1 (ID TEXT)")
-                     backup.btnBackup2.PerformClick()
+                     backup.btnBackups.PerformClick()
                      Dim saved As String = ItemsOf(backup.CheckedListBox1).Single(Function(n) n.StartsWith("term1_"))
 
                      backup.CheckedListBox1.SelectedItem = "textbooks.mdb"

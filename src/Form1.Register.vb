@@ -278,12 +278,11 @@ Partial Public Class Form1
         Dim need = CInt(Val(txtneed.Text))
 
         ' Safe date handling
-        Dim isuedday As Integer = 0
-        Dim isueddate As Object = DBNull.Value
+        Dim issuedDate As Object = DBNull.Value
         ' If the text is not a date, ISSUED stays DBNull and the row is stored without an issue
         ' date.
         If IsDate(txtissued.Text) Then
-            isueddate = CDate(txtissued.Text)
+            issuedDate = CDate(txtissued.Text)
         End If
 
         Try
@@ -326,7 +325,7 @@ Partial Public Class Form1
                     cmd.Parameters.AddWithValue("?", good)                ' GOOD
                     cmd.Parameters.AddWithValue("?", torn)                ' TORN
                     cmd.Parameters.AddWithValue("?", need)                ' NEED
-                    cmd.Parameters.AddWithValue("?", isueddate)           ' ISSUED
+                    cmd.Parameters.AddWithValue("?", issuedDate)          ' ISSUED
 
                     cmd.ExecuteNonQuery()
                 End Using
@@ -710,7 +709,6 @@ Partial Public Class Form1
 
             ' Refresh the DataGridView
             If Me.Controls.ContainsKey("DataGridView1") Then
-                Dim dgv As DataGridView = CType(Me.Controls("DataGridView1"), DataGridView)
                 ' This view lasts until the next Binding_data call, which reloads from connString.
                 DataGridView1.DataSource = HandboekDataSet.Table1
             End If

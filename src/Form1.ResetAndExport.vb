@@ -10,8 +10,7 @@ Partial Public Class Form1
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
         Dim result = MessageBox.Show("This will reset everything. Are you sure?", "Confirm Reset", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-        ' vbYes has the same value as DialogResult.Yes, so the comparison holds.
-        If result = vbYes Then
+        If result = DialogResult.Yes Then
             DeleteAllRecords()
             MessageBox.Show("All records have been deleted.", "Reset Complete", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -41,7 +40,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         Dim result = MessageBox.Show("This will delete ALL records for cycle '" & txtDeleteCycle.Text.Trim() & "'." & vbCrLf & "Are you sure?", "Confirm Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-        If result = vbYes Then
+        If result = DialogResult.Yes Then
             Try
                 Dim deletedCount As Integer = DeleteRecordsByCycle(txtDeleteCycle.Text.Trim())
                 MessageBox.Show(deletedCount & " record(s) deleted.", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)

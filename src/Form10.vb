@@ -53,14 +53,14 @@ Public Class Form10
             Dim connStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbpath};Persist Security Info=False;"
 
             ' Use a new tableAdapter with its own connection to the database file
-            Dim Table2TableAdapter As New hboekDataSetTableAdapters.Table2TableAdapter
+            Dim tableAdapter As New hboekDataSetTableAdapters.Table2TableAdapter
             ' This connection replaces the adapter's designer connection, so the report reads the
             ' file under the common application data folder.
-            Table2TableAdapter.Connection = New OleDbConnection(connStr)
+            tableAdapter.Connection = New OleDbConnection(connStr)
 
             ' Fill the dataset
             Dim ds As New hboekDataSet
-            Table2TableAdapter.Fill(ds.Table2)
+            tableAdapter.Fill(ds.Table2)
 
             ' The name "DataSet1" must match the data source named in Reporthome.rdlc, as the
             ' designer setup also uses it.

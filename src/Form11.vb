@@ -64,8 +64,8 @@ Public Class Form11
         Dim schoolName As String = GetSchoolName()
         ' The report must declare a SchoolName parameter, because SetParameters rejects names the
         ' report does not define.
-        Dim sqlreportparameter As New Microsoft.Reporting.WinForms.ReportParameter("SchoolName", schoolName)
-        ReportViewer1.LocalReport.SetParameters(sqlreportparameter)
+        Dim schoolNameParam As New Microsoft.Reporting.WinForms.ReportParameter("SchoolName", schoolName)
+        ReportViewer1.LocalReport.SetParameters(schoolNameParam)
         ' Refresh the report viewer to show the report
         ReportViewer1.RefreshReport()
         ReportViewer1.RefreshReport()

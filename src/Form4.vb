@@ -76,7 +76,6 @@ Public Class Form4
                 ' Try parsing text as date
                 Dim strDate = cell.GetString()
                 If DateTime.TryParse(strDate, dateValue) Then
-                    dateValue = Date.Parse(cell.GetString())
                     Return dateValue.ToString("dd/MM/yyyy")
                 End If
             End If
@@ -139,7 +138,7 @@ Public Class Form4
                         updateCmd.Parameters.AddWithValue("@TITLE", row.Cells(2).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@DISTRIBUTOR", row.Cells(3).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@ISBN", row.Cells(4).Value?.ToString())
-                        updateCmd.Parameters.AddWithValue("@GRADENAME", row.Cells(5).Value?.ToString())
+                        updateCmd.Parameters.AddWithValue("@GRADE", row.Cells(5).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@CLASSNAME", row.Cells(6).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@CYCLE", row.Cells(7).Value?.ToString())
                         updateCmd.Parameters.AddWithValue("@SUBJECT", row.Cells(8).FormattedValue.ToString())
@@ -371,8 +370,7 @@ Public Class Form4
 
 
             Catch ex As Exception
-                Dim errorMsg As Exception = ex
-                MessageBox.Show("❌ Error: " & errorMsg.Message)
+                MessageBox.Show("❌ Error: " & ex.Message)
             Finally
                 Me.Cursor = Cursors.Default
                 Button1.Enabled = True

@@ -99,21 +99,21 @@ Public Class Form7
         Dim selectedClassname As String = cmbclassname.Text.Trim()
 
         ' ========== Fetch data ==========
-        Dim allStudents As DataTable
+        Dim textbooks As DataTable
         Try
-            allStudents = GetFilteredData(selectedPhase, selectedGrade, selectedClassname)
+            textbooks = GetFilteredData(selectedPhase, selectedGrade, selectedClassname)
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & ex.InnerException?.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End Try
 
         ' ========== Check for data ==========
-        If allStudents.Rows.Count = 0 Then
+        If textbooks.Rows.Count = 0 Then
             MessageBox.Show("No data found for the selected filters.", "No Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return
         End If
 
-        Dim schoolName As String = (GetSchoolName())
+        Dim schoolName As String = GetSchoolName()
 
         ' ========== Setup report ==========
         ReportViewer1.Reset()
@@ -121,7 +121,7 @@ Public Class Form7
 
         ReportViewer1.LocalReport.DataSources.Clear()
         ' "DataSet1" must match the dataset name declared in the report definition.
-        ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", allStudents))
+        ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", textbooks))
 
         ' Pass multiple parameters
         Dim parameters As New List(Of ReportParameter) From {
@@ -136,7 +136,7 @@ Public Class Form7
     End Sub
 
     Private Function GetFilteredData(PHASE As String, GRADE As String, CLASSNAME As String) As DataTable
-        Dim students As New DataTable()
+        Dim textbooks As New DataTable()
         Dim dbPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB", "handboek.mdb")
         Dim connStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbPath}"
 
@@ -175,7 +175,7 @@ Public Class Form7
                         cmd.Parameters.AddWithValue("?", param)
                     Next
                     Using adapter As New OleDbDataAdapter(cmd)
-                        adapter.Fill(students)
+                        adapter.Fill(textbooks)
                     End Using
                 End Using
             End Using
@@ -184,7 +184,7 @@ Public Class Form7
             Throw New ApplicationException("Error fetching filtered data.", ex)
         End Try
 
-        Return students
+        Return textbooks
     End Function
 
     ''' <summary>

@@ -49,8 +49,6 @@ Public Class Form8
 
 
     Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim dbPath As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "HSTB\hboek.mdb")
-
         Me.Table2TableAdapter.Fill(Me.HboekDataSet.Table2)
 
         Timer1.Interval = 5000 ' 5 seconds
@@ -292,8 +290,8 @@ Public Class Form8
     End Sub
 
     Private Sub NumericKeyPress(sender As Object, e As KeyPressEventArgs)
-        ' ChrW(8) is backspace. Every other key except 0 and 1 is swallowed.
-        If Not (e.KeyChar = ChrW(8) OrElse e.KeyChar = "0"c OrElse e.KeyChar = "1"c) Then
+        ' Every key except backspace, 0 and 1 is swallowed.
+        If Not (e.KeyChar = ControlChars.Back OrElse e.KeyChar = "0"c OrElse e.KeyChar = "1"c) Then
             e.Handled = True
         End If
     End Sub
@@ -571,7 +569,7 @@ Public Class Form8
 
         ' MaxLength is 7, so text such as "10" can still be typed here. Insert's check then
         ' rejects anything but a single 0 or 1.
-        If Not (e.KeyChar = ChrW(8) OrElse e.KeyChar = "0"c OrElse e.KeyChar = "1"c) Then
+        If Not (e.KeyChar = ControlChars.Back OrElse e.KeyChar = "0"c OrElse e.KeyChar = "1"c) Then
             e.Handled = True
             System.Media.SystemSounds.Beep.Play()
         End If

@@ -31,9 +31,9 @@ Public Class INVENTORY
     Private Sub INVENTORY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cmbCycle.Items.Clear()
         ' Add years dynamically (starting year and the next 49 years)
-        Dim currentYear As Integer = 2025
+        Dim firstYear As Integer = 2025
         ' This yields 2025 through 2074, fifty entries.
-        For i As Integer = currentYear To currentYear + 49
+        For i As Integer = firstYear To firstYear + 49
             cmbCycle.Items.Add(i.ToString())
         Next
 
@@ -113,9 +113,9 @@ Public Class INVENTORY
         ' WHERE 1=1 lets the optional filter be appended with a plain AND.
         Dim query As String = "SELECT * FROM Table1 WHERE 1=1"
 
-        Using constring As New OleDb.OleDbConnection(source)
+        Using conn As New OleDb.OleDbConnection(source)
             Using cm As New OleDb.OleDbCommand()
-                cm.Connection = constring
+                cm.Connection = conn
 
                 ' Match CYCLE ignoring case ("All" in any case matches every cycle)
                 If CYCLE.ToUpper() <> "ALL" Then

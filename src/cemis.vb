@@ -46,13 +46,13 @@ Public Class cemis
                 Exit Sub
             End If
 
-            Dim accdbConnStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbPath};Persist Security Info=False;"
+            Dim connStr As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={dbPath};Persist Security Info=False;"
 
             ' ✅ Load data into DataTable
             Dim adp As New hboekDataSetTableAdapters.Table2TableAdapter()
             ' Points the adapter at the database file under the common application data folder
             ' instead of its built-in connection string.
-            adp.Connection = New OleDbConnection(accdbConnStr)
+            adp.Connection = New OleDbConnection(connStr)
             Dim ds As New hboekDataSet()
             adp.Fill(ds.Table2)
 
@@ -68,9 +68,9 @@ Public Class cemis
             Dim schoolName As String = GetSchoolName()
 
             ' ✅ Pass schoolName as report parameter SchoolName
-            Dim p1 As New ReportParameter("SchoolName", schoolName)
+            Dim schoolNameParam As New ReportParameter("SchoolName", schoolName)
             ' Name must match the report's parameter.
-            ReportViewer1.LocalReport.SetParameters(p1)
+            ReportViewer1.LocalReport.SetParameters(schoolNameParam)
 
             ' ✅ Refresh report
             ReportViewer1.RefreshReport()

@@ -1,13 +1,13 @@
 Imports TEXTBOOK
 
-''' <summary>Form5 and Form6, the backups of the textbook and learner databases (J19, J33).</summary>
+''' <summary>Form5 and Form6, the backups of the textbook and learner databases.</summary>
 Public Class BackupTests
     Private Shared Function ItemsOf(list As CheckedListBox) As String()
         Return list.Items.Cast(Of String)().ToArray()
     End Function
 
     <Fact>
-    Public Sub J19_BacksUpListsRemovesAndRestoresTheTextbookDatabase()
+    Public Sub BacksUpListsRemovesAndRestoresTheTextbookDatabase()
         OnUi(Sub()
                  If Directory.Exists("C:\Backup") Then Directory.Delete("C:\Backup", True)
                  Textbooks("INSERT INTO Table1 (ID, TITLE) VALUES ('T1', 'Kept in the backup')")
@@ -56,7 +56,7 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub J33_BacksUpListsRemovesAndRestoresTheLearnerDatabase()
+    Public Sub BacksUpListsRemovesAndRestoresTheLearnerDatabase()
         OnUi(Sub()
                  If Directory.Exists("C:\Backup\LEARNERS") Then Directory.Delete("C:\Backup\LEARNERS", True)
                  Learners("INSERT INTO Table2 (ID, LEARNER) VALUES ('L1', 'Kept in the backup')")

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports TEXTBOOK
 
-''' <summary>Form8, the learner register (J24 to J31 and its buttons to the other screens).</summary>
+''' <summary>Form8, the learner register and its buttons to the other screens.</summary>
 Public Class LearnerTests
     Private Shared Function OpenLearners() As Form8
         Textbooks("INSERT INTO Table2 (SchoolName) VALUES ('Greenfield High')")
@@ -24,7 +24,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J24_ShowsTheLearnerRecords()
+    Public Sub ShowsTheLearnerRecords()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Assert.Equal({"L1", "L2", "L3"}, GridIds(screen))
@@ -34,7 +34,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J25_InsertsOneRowPerCheckedSubjectAndRefusesBadInput()
+    Public Sub InsertsOneRowPerCheckedSubjectAndRefusesBadInput()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Using dialogs As New Dialogs()
@@ -79,7 +79,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J26_ARowFillsTheFieldsToUpdateDeleteOrClear()
+    Public Sub ARowFillsTheFieldsToUpdateDeleteOrClear()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Using dialogs As New Dialogs()
@@ -109,7 +109,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J27_SearchesByGradeAndClassAndShowsAllAgainAfterTenSeconds()
+    Public Sub SearchesByGradeAndClassAndShowsAllAgainAfterTenSeconds()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Using dialogs As New Dialogs()
@@ -133,7 +133,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J28_PutsIssuedAndReturnedDatesAndReturnsAllOpenRecords()
+    Public Sub PutsIssuedAndReturnedDatesAndReturnsAllOpenRecords()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  screen.DateTimePicker1.Value = New Date(2026, 1, 15)
@@ -152,7 +152,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J29_ResetDeletesAllLearnerRecordsAfterYes()
+    Public Sub ResetDeletesAllLearnerRecordsAfterYes()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Using dialogs As New Dialogs(DialogResult.No, DialogResult.Yes)
@@ -167,7 +167,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J30_ExportsTheLearnerListPdf()
+    Public Sub ExportsTheLearnerListPdf()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Dim pdf As String = Path.Combine(Path.GetTempPath(), "learner-list.pdf")
@@ -189,7 +189,7 @@ Public Class LearnerTests
     End Sub
 
     <Fact>
-    Public Sub J31_GridCellsQ1ToDQ4TakeOnly0Or1()
+    Public Sub GridCellsQ1ToDQ4TakeOnly0Or1()
         OnUi(Sub()
                  Dim screen = OpenLearners()
                  Dim validating = GetType(DataGridViewCellValidatingEventArgs).GetConstructors(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Single()

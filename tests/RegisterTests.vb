@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Text
 Imports TEXTBOOK
 
-''' <summary>Form1, the textbook register (J3 to J17 and its buttons to the other screens).</summary>
+''' <summary>Form1, the textbook register and its buttons to the other screens.</summary>
 Public Class RegisterTests
     Private Shared Sub Seed()
         Textbooks("INSERT INTO Table2 (SchoolName) VALUES ('Greenfield High');
@@ -40,7 +40,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J3_ShowsTheRecordsAndReloadsThemOnEachTick()
+    Public Sub ShowsTheRecordsAndReloadsThemOnEachTick()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Assert.Equal({"T1", "T2"}, GridIds(register))
@@ -53,7 +53,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J4_APhaseFillsTheGradeSubjectAndClassLists()
+    Public Sub APhaseFillsTheGradeSubjectAndClassLists()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  register.cmbphase.SelectedItem = "FET"
@@ -67,7 +67,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J5_InsertsARecordAndRefusesMissingFieldsAndADuplicateID()
+    Public Sub InsertsARecordAndRefusesMissingFieldsAndADuplicateID()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs()
@@ -92,7 +92,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J6_ClickingARowFillsTheFields()
+    Public Sub ClickingARowFillsTheFields()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  ClickRow(register, 1)
@@ -103,7 +103,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J7_UpdatesTheRecordInTheFieldsAndAsksForAnID()
+    Public Sub UpdatesTheRecordInTheFieldsAndAsksForAnID()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs()
@@ -122,7 +122,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J8_DeletesTheRecordInTheFieldsAndAsksForAnID()
+    Public Sub DeletesTheRecordInTheFieldsAndAsksForAnID()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs()
@@ -139,7 +139,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J9_NewClearsTheFields()
+    Public Sub NewClearsTheFields()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  ClickRow(register, 0)
@@ -150,7 +150,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J10_CalculatesNeedAndTorn()
+    Public Sub CalculatesNeedAndTorn()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  register.txttotal.Text = "30"
@@ -169,7 +169,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J11_SearchesByTitleOrGrade()
+    Public Sub SearchesByTitleOrGrade()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  register.txtSearch.Text = "words"
@@ -183,7 +183,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J12_PutsTheIssueDateIntoItsField()
+    Public Sub PutsTheIssueDateIntoItsField()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  register.DateTimePicker1.Value = New Date(2026, 3, 9)
@@ -195,7 +195,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J13_SetsTheReturnDateOfEveryRecord()
+    Public Sub SetsTheReturnDateOfEveryRecord()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs()
@@ -208,7 +208,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J14_ResetDeletesAllRecordsOnlyAfterYes()
+    Public Sub ResetDeletesAllRecordsOnlyAfterYes()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs(DialogResult.No, DialogResult.Yes)
@@ -223,7 +223,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J15_DeletesTheRecordsOfOneCycle()
+    Public Sub DeletesTheRecordsOfOneCycle()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs()
@@ -248,7 +248,7 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub J16_ExportsTheHomeLanguageAndMathematicsReport()
+    Public Sub ExportsTheHomeLanguageAndMathematicsReport()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Dim pdf As String = Path.Combine(Path.GetTempPath(), "textbook-report.pdf")
@@ -276,7 +276,7 @@ Public Class RegisterTests
     End Function
 
     <Fact>
-    Public Sub J17_ExitsAfterYesAndShowsAbout()
+    Public Sub ExitsAfterYesAndShowsAbout()
         OnUi(Sub()
                  Dim register = OpenRegister()
                  Using dialogs As New Dialogs(DialogResult.OK, DialogResult.No, DialogResult.Yes)

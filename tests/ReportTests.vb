@@ -1,7 +1,7 @@
 Imports Microsoft.Reporting.WinForms
 Imports TEXTBOOK
 
-''' <summary>The report screens: Form2's textbook reports and Form10's learner reports (J20 to J23, J34 to J38).</summary>
+''' <summary>The report screens: Form2's textbook reports and Form10's learner reports.</summary>
 Public Class ReportTests
     Private Shared Sub Seed()
         Textbooks("INSERT INTO Table2 (SchoolName) VALUES ('Greenfield High');
@@ -26,7 +26,7 @@ Public Class ReportTests
     End Function
 
     <Fact>
-    Public Sub J20_Raport1ShowsAllTextbooksWithTheSchoolName()
+    Public Sub Raport1ShowsAllTextbooksWithTheSchoolName()
         OnUi(Sub()
                  OpenReports().Raport1ToolStripMenuItem.PerformClick()
                  Dim report = Harness.Shown(Of Raport1)()
@@ -38,7 +38,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J21_Raport2ShowsAllTextbooksWithTheSchoolName()
+    Public Sub Raport2ShowsAllTextbooksWithTheSchoolName()
         OnUi(Sub()
                  Dim reports = OpenReports()
                  reports.Raport2ToolStripMenuItem.PerformClick()
@@ -53,7 +53,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J22_Form7ReportsTextbooksByPhaseGradeAndClass()
+    Public Sub Form7ReportsTextbooksByPhaseGradeAndClass()
         OnUi(Sub()
                  OpenReports().Form7ToolStripMenuItem.PerformClick()
                  Dim report = Harness.Shown(Of Form7)()
@@ -80,7 +80,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J23_InventoryReportsTheTextbooksOfOneCycle()
+    Public Sub InventoryReportsTheTextbooksOfOneCycle()
         OnUi(Sub()
                  OpenReports().INVENTORYToolStripMenuItem.PerformClick()
                  Dim report = Harness.Shown(Of INVENTORY)()
@@ -113,7 +113,7 @@ Public Class ReportTests
     End Function
 
     <Fact>
-    Public Sub J34_Form10ReportsAllLearnersOnOpening()
+    Public Sub Form10ReportsAllLearnersOnOpening()
         OnUi(Sub()
                  Seed()
                  Dim reports As New Form10()
@@ -123,7 +123,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J35_TextbooksPerClassReportsLearnersByGradeAndClass()
+    Public Sub TextbooksPerClassReportsLearnersByGradeAndClass()
         OnUi(Sub()
                  OpenLearnerReport(Function(f) f.RadioButton1)
                  Dim view = Shown(Harness.Shown(Of Reportlearner)().ReportViewer1)
@@ -133,7 +133,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J36_Form11ReportsTheLearnersTextbooksIssuedAndReturned()
+    Public Sub Form11ReportsTheLearnersTextbooksIssuedAndReturned()
         OnUi(Sub()
                  OpenLearnerReport(Function(f) f.RadioButton2)
                  Dim view = Shown(Harness.Shown(Of Form11)().ReportViewer1)
@@ -143,7 +143,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J37_CemisReportsTitlesAndTotalsPerClass()
+    Public Sub CemisReportsTitlesAndTotalsPerClass()
         OnUi(Sub()
                  OpenLearnerReport(Function(f) f.RadioButton3)
                  Dim view = Shown(Harness.Shown(Of cemis)().ReportViewer1)
@@ -159,7 +159,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J38_Form12SearchesByCemisNumber()
+    Public Sub Form12SearchesByCemisNumber()
         OnUi(Sub()
                  OpenLearnerReport(Function(f) f.RadioButton4)
                  Dim search = Harness.Shown(Of Form12)()

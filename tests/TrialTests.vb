@@ -1,9 +1,9 @@
 Imports TEXTBOOK
 
-''' <summary>Form3, the trial and school screen the program starts with (J1, J2).</summary>
+''' <summary>Form3, the trial and school screen the program starts with.</summary>
 Public Class TrialTests
     <Fact>
-    Public Sub J1_RegistersTheSchoolNameAndUpdatesIt()
+    Public Sub RegistersTheSchoolNameAndUpdatesIt()
         OnUi(Sub()
                  Using dialogs As New Dialogs()
                      Dim screen As New Form3()
@@ -28,7 +28,7 @@ Public Class TrialTests
     End Sub
 
     <Fact>
-    Public Sub J2_StartsThroughTheTrialAndClosesOnAWrongKey()
+    Public Sub StartsThroughTheTrialAndClosesOnAWrongKey()
         OnUi(Sub()
                  Global.TEXTBOOK.My.MySettings.Default.Tend = "No"
                  Global.TEXTBOOK.My.MySettings.Default.Trial = 2
